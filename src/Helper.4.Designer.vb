@@ -1,0 +1,65 @@
+Partial Class Helper
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Cpusage2 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As Label
+    Friend WithEvents btnRight3 As Label
+    Friend WithEvents btnLeft3 As Label
+    Friend WithEvents tbPublicIP2 As Label
+    Friend WithEvents Weathergroupbox As GroupBox
+    Friend WithEvents btnRight2 As Label
+    Friend WithEvents tbCity2 As Label
+    Friend WithEvents lbNowDegree2 As Label
+    Friend WithEvents btnLeft2 As Label
+    Friend WithEvents Newsgroupbox As GroupBox
+    Friend WithEvents clickhereformore2 As Label
+    Friend WithEvents btnRight4 As Label
+    Friend WithEvents btnLeft4 As Label
+    Friend WithEvents latenews2 As Label
+    Friend WithEvents diskusage2 As Label
+    Friend WithEvents Diskusage As Label
+    Friend WithEvents countdownTimerbeginend As Timer
+    Friend WithEvents lastoperationlbl As TextBox
+    Friend WithEvents Loglbll As Label
+    Friend WithEvents FlowLayoutPanel2 As FlowLayoutPanel
+    Friend WithEvents Premium_version_sample_pic2_btn As PictureBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents registerkey1txt As RichTextBox
+    Friend WithEvents Linkbtn As Button
+    Friend WithEvents Premiumbtn As Button
+    Friend WithEvents closebtn As Button
+    Friend WithEvents minimizebtn As Button
+    Friend WithEvents Helpbtn As Button
+    Friend WithEvents Powerinfogroupbox As GroupBox
+    Friend WithEvents BatteryStatus As Label
+    Friend WithEvents PowerLineStatus As Label
+    Friend WithEvents BatteryLevel As Label
+    Friend WithEvents Label42 As Label
+    Friend WithEvents Label44 As Label
+    Friend WithEvents Temperatureinfogroupbox As GroupBox
+    Friend WithEvents CPUTemperature As Label
+    Friend WithEvents MainboardTemperature As Label
+    Friend WithEvents GPUTemperature As Label
+    Friend WithEvents Label45 As Label
+    Friend WithEvents Label47 As Label
+    Friend WithEvents FanSpeed As Label
+    Friend WithEvents Weatherdescription2 As Label
+    Friend WithEvents blogbtn As Button
+    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents Version2 As Label
+    Friend WithEvents Label40 As Label
+    Friend WithEvents Generalsettingsflow As FlowLayoutPanel
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Startminimizedbox As CheckBox
+    Friend WithEvents Startup As CheckBox
+    Friend WithEvents Usefulinfobox As CheckBox
+    Friend WithEvents Label35 As Label
+    Friend WithEvents CompatibilityModeCheckbox As CheckBox
+    Friend WithEvents RandomizeTurnONOFFbox As CheckBox
+    Friend WithEvents KeepmonitoraliveafterTurnONbox As CheckBox
+    Friend WithEvents suspendcomputerturnoffbox As CheckBox
+    Friend WithEvents Disabletooltipsbox As CheckBox
+    Friend WithEvents Disablenetworkcheckbox As CheckBox
+    Friend WithEvents Forceturnoffcheckbox As CheckBox
+
+End Class
