@@ -271,4 +271,236 @@ Partial Public Class Helper
     Friend WithEvents DebugBox As CheckBox
     Friend WithEvents clear_log_btn As Label
     Friend WithEvents ChecksystemWakeup As Timer
+
+    ''' <summary>
+    ''' One INPUT for SendInput, with the mouse member of its union; the marshaller pads it to the
+    ''' size Windows expects on 32 and 64 bits.
+    ''' </summary>
+    <StructLayout(LayoutKind.Sequential)>
+    Public Structure INPUT_TYPE
+        Public dwType As Integer
+        Public mi As MOUSEINPUT
+    End Structure
+
+    <StructLayout(LayoutKind.Sequential)>
+    Public Structure MOUSEINPUT
+        Public dx As Integer
+        Public dy As Integer
+        Public mouseData As Integer
+        Public dwFlags As Integer
+        Public time As Integer
+        Public dwExtraInfo As IntPtr
+    End Structure
+
+    <StructLayout(LayoutKind.Sequential)>
+    Public Structure LASTINPUTINFO
+        Public cbSize As UInteger
+        Public dwTime As UInteger
+    End Structure
+
+    <Flags>
+    Public Enum EXECUTION_STATE As UInteger
+        ES_SYSTEM_REQUIRED = &H1UI
+        ES_DISPLAY_REQUIRED = &H2UI
+        ES_AWAYMODE_REQUIRED = &H40UI
+        ES_CONTINUOUS = &H80000000UI
+    End Enum
+    ''' <summary>
+    ''' The account server's address; LANVEVIO_SERVER, read at start, points it elsewhere (a test
+    ''' server on this machine).
+    ''' </summary>
+    Private Const AccountServerAddress As String = "https://status-keeper.example/app/"
+    Private Shared ReadOnly ServerUrl As String = If(Environment.GetEnvironmentVariable("LANVEVIO_SERVER"), AccountServerAddress)
+    Private linksPanel As GroupBox
+    Private isNewUser As Boolean
+    Private trialDays As Integer
+
+    Public Sub New()
+        InitializeComponent()
+        appData = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Lanvevio")
+        IO.Directory.CreateDirectory(appData)
+        exePath = Application.ExecutablePath
+        Dim local As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+        teamspath = IO.Path.Combine(local, "Microsoft", "Teams", "current", "Teams.exe")
+        Newteamspath = IO.Path.Combine(local, "Microsoft", "WindowsApps", "ms-teams.exe")
+        skypepath = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), "Microsoft Office", "root", "Office16", "lync.exe")
+        zoompath = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Zoom", "bin", "Zoom.exe")
+        countDownWatch1 = New Stopwatch()
+        rand = New Random()
+        linksPanel = LinksutilitiesfreeGroupBox
+        ClientSize = New Size(207, 367)
+    End Sub
+
+    ''' <summary>
+    ''' SHA-512 of the machine's name, processor count, operating system and network card
+    ''' addresses, as 128 upper-case hex characters.
+    ''' </summary>
+    Public Function Get_HWID() As String
+        Dim source As New System.Text.StringBuilder(Environment.MachineName & "|" & Environment.ProcessorCount & "|" & Environment.OSVersion.ToString())
+        For Each nic In Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces().OrderBy(Function(n) n.Id)
+            source.Append("|" & nic.GetPhysicalAddress().ToString())
+        Next
+        Using sha As Security.Cryptography.SHA512 = Security.Cryptography.SHA512.Create()
+            _hwid = String.Concat(sha.ComputeHash(System.Text.Encoding.UTF8.GetBytes(source.ToString())).Select(Function(b) b.ToString("X2")))
+        End Using
+        gethwid.Text = _hwid
+        Return _hwid
+    End Function
+
+    ''' <summary>
+    ''' Sends one request to the account server and returns its plain-text answer.
+    ''' </summary>
+    Private Function AskServer(action As String, Optional query As String = "", Optional timeoutMs As Integer = 10000) As String
+        Dim request As Net.HttpWebRequest = CType(Net.WebRequest.Create(ServerUrl & action & "?id=" & Uri.EscapeDataString(If(_hwid, Get_HWID())) & query), Net.HttpWebRequest)
+        request.Timeout = timeoutMs
+        Using response As Net.WebResponse = request.GetResponse(), reader As New IO.StreamReader(response.GetResponseStream())
+            Return reader.ReadToEnd()
+        End Using
+    End Function
+
+    Public ReadOnly Property IsConnectedToInternet As Boolean
+        Get
+            Try
+                AskServer("ping", "", 3000)
+                Return True
+            Catch ex As Net.WebException
+                Return False
+            End Try
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Fetches this ID's account (key=value lines) and fills the labels the forms read. An
+    ''' unreachable server or an answer without a type leaves every label as it was.
+    ''' </summary>
+    Public Async Function Loginonline() As Task
+        Dim answer As String
+        Try
+            answer = Await Task.Run(Function() AskServer("account"))
+        Catch ex As Exception
+            LogError("Account check failed: " & ex.Message, "Q4vLx9Tn2", "")
+            Return
+        End Try
+        Dim account As New Dictionary(Of String, String)
+        For Each line In answer.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            Dim eq As Integer = line.IndexOf("="c)
+            If eq > 0 Then account(line.Substring(0, eq)) = line.Substring(eq + 1)
+        Next
+        If Not account.ContainsKey("type") Then
+            LogError("Account check gave no account type.", "Q4vLx9Tn3", answer)
+            Return
+        End If
+        Dim value = Function(key As String) If(account.ContainsKey(key), account(key), "")
+        referral_code = value("code")
+        email = value("email")
+        Registeredby = value("referrer")
+        extradays = value("extradays")
+        isNewUser = value("new") = "True"
+        Integer.TryParse(value("trialdays"), trialDays)
+        Accountype_label.Text = value("type")
+        affiliate_code.Text = referral_code
+        Affiliate_code_textbox.Text = referral_code
+        affiliate_points.Text = value("points")
+        affiliate_points2.Text = value("points")
+        email_activated_label.Text = email
+        Referralregister_label.Text = Registeredby
+        trialonlydays.Text = value("premiumdays")
+        Trial_label.Text = value("premiumdays") & " days left"
+        Getversionbox.Text = value("version")
+        Referrals_program.price1 = value("price1")
+        Referrals_program.price2 = value("price2")
+        Referrals_program.price3 = value("price3")
+        Referrals_program.extradays = extradays
+        Referrals_program.totalnewuser = value("newuserdays")
+        If {"Free", "Freemium", "PermanentPremium"}.Contains(Accountype_label.Text) Then UpdateInterface(Accountype_label.Text)
+    End Function
+
+    ''' <summary>
+    ''' Checks the account, welcomes a new ID with the trial popup and shows the new-version label
+    ''' when the server's version is newer than this one.
+    ''' </summary>
+    Public Async Function Validacao() As Task
+        Await Loginonline()
+        If isNewUser Then
+            isNewUser = False
+            Dim popup As New ShowTrialPopup("False") With {.DaysTrial = trialDays, .additional_days = CInt(Val(extradays))}
+            popup.Show()
+        End If
+        Dim web As Version = Nothing, local As Version = Nothing
+        If Version.TryParse(Getversionbox.Text.TrimStart("V"c, "v"c), web) AndAlso Version.TryParse(Versaolabel.Text.TrimStart("V"c, "v"c), local) AndAlso web > local Then
+            Newversionnotify.Show()
+            LogAction("New version available: " & Getversionbox.Text & ".")
+        Else
+            Newversionnotify.Hide()
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Lays the window out for the account type: which links panel Linkbtn opens, the trial days
+    ''' and the premium button.
+    ''' </summary>
+    Public Sub UpdateInterface(accountType As String)
+        Accountype_label.Text = accountType
+        linksPanel = If(accountType = "Free", LinksutilitiesfreeGroupBox, LinksutilitiespremiumGroupBox)
+        Trial_label.Visible = accountType = "Freemium"
+        Premiumbtn.Visible = accountType <> "PermanentPremium"
+        Select Case accountType
+            Case "Free"
+                Accountype_sub_label.Text = "Free version"
+            Case "Freemium"
+                Accountype_sub_label.Text = "Premium: " & Trial_label.Text
+            Case Else
+                Accountype_sub_label.Text = "Premium for life"
+        End Select
+    End Sub
+
+    Public Sub LogAction(text As String)
+        WriteLog(text)
+        lastoperationlbl.Text = "Log : " & text
+    End Sub
+
+    Public Sub LogError(text As String, code As String, extra As String)
+        WriteLog("ERROR " & code & ": " & text & If(extra = "", "", " (" & extra & ")"))
+    End Sub
+
+    Private Sub WriteLog(text As String)
+        Dim line As String = Date.Now.ToString("yyyy-MM-dd HH:mm:ss") & " " & text
+        Debugtextbox.AppendText(line & vbCrLf)
+        Try
+            IO.File.AppendAllText(IO.Path.Combine(appData, "Helper.log"), line & Environment.NewLine)
+        Catch ex As IO.IOException
+            Debugtextbox.AppendText("Log file not written: " & ex.Message & vbCrLf)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Sends one registration to the account server and logs its answer.
+    ''' </summary>
+    Private Function Register(action As String, query As String, what As String) As String
+        Try
+            Dim answer As String = AskServer(action, query).Trim()
+            LogAction(what & ": " & answer)
+            Return answer
+        Catch ex As Net.WebException
+            LogError(what & " failed: " & ex.Message, "R7kWm3Zp" & action, "")
+            Return ""
+        End Try
+    End Function
+
+    Public Sub Registoremail(mail As String)
+        Register("email", "&email=" & Uri.EscapeDataString(mail), "E-mail registration")
+    End Sub
+
+    Public Sub Registoadicionardias(days As String)
+        Register("convert", "&days=" & Uri.EscapeDataString(days), "Premium days request")
+    End Sub
+
+    Public Sub Registoreferrals(code As String)
+        Register("referral", "&code=" & Uri.EscapeDataString(code), "Referral code")
+    End Sub
+
+    Public Sub GO_PREMIUM()
+        Dim popup As New ShowTrialPopup(If(Network_status_label.Text = "Offline", "offline", "True"))
+        popup.Show()
+    End Sub
 End Class
