@@ -329,6 +329,7 @@ Partial Public Class Helper
         rand = New Random()
         linksPanel = LinksutilitiesfreeGroupBox
         ClientSize = New Size(207, 367)
+        LoadConfig()
     End Sub
 
     ''' <summary>
@@ -502,5 +503,197 @@ Partial Public Class Helper
     Public Sub GO_PREMIUM()
         Dim popup As New ShowTrialPopup(If(Network_status_label.Text = "Offline", "offline", "True"))
         popup.Show()
+    End Sub
+    ' ---- Window and screens ----
+
+    Private Sub Closebtn_Click(sender As Object, e As EventArgs) Handles closebtn.Click, CloseToolStripMenuItem.Click
+        LogAction("Application closed.")
+        NotifyIcon1.Visible = False
+        Application.Exit()
+    End Sub
+
+    Private Sub Minimizebtn_Click(sender As Object, e As EventArgs) Handles minimizebtn.Click
+        NotifyIcon1.Visible = True
+        Hide()
+    End Sub
+
+    Private Sub NotifyIcon1_MouseClick(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.MouseClick
+        If e.Button <> MouseButtons.Left Then Return
+        Show()
+        NotifyIcon1.Visible = False
+    End Sub
+
+    Private Sub BtnPin_Click(sender As Object, e As EventArgs) Handles btnPin.Click
+        TopMost = Not TopMost
+        OnTop.Checked = TopMost
+        btnPin.ForeColor = If(TopMost, Color.Red, Color.DarkKhaki)
+    End Sub
+
+    ''' <summary>
+    ''' Moves a panel parked outside the window into view at the place given, and widens the window
+    ''' to show it; ParkPanels puts every moved panel back and narrows the window to the bar.
+    ''' </summary>
+    Private ReadOnly parked As New Dictionary(Of Control, Point)
+
+    Private Sub ShowPanel(panel As Control, place As Point)
+        If Not parked.ContainsKey(panel) Then parked(panel) = panel.Location
+        panel.Location = place
+        panel.Show()
+        panel.BringToFront()
+        ClientSize = New Size(Math.Max(207, parked.Keys.Max(Function(p) p.Right) + 2), Math.Max(367, parked.Keys.Max(Function(p) p.Bottom)))
+    End Sub
+
+    Private Sub ParkPanels()
+        For Each panel In parked
+            panel.Key.Location = panel.Value
+        Next
+        parked.Clear()
+        ClientSize = New Size(207, 367)
+    End Sub
+
+    Private Sub Linkbtn_Click(sender As Object, e As EventArgs) Handles Linkbtn.Click
+        Dim wasOpen As Boolean = parked.ContainsKey(linksPanel)
+        ParkPanels()
+        If Not wasOpen Then ShowPanel(linksPanel, New Point(218, -2))
+    End Sub
+
+    Private Sub LinksutilitiespremiumGroupBox_Enter(sender As Object, e As EventArgs) Handles LinksutilitiespremiumGroupBox.Enter
+
+    End Sub
+
+    Private Sub Referals_btn_Click(sender As Object, e As EventArgs) Handles Referals_btn.Click
+        Try
+            Referrals_program.Show()
+        Catch ex As InvalidOperationException
+            ' The form reads the points as a number, which only an account check fills in.
+            LogError("The referral program needs the account server: " & ex.Message, "Hn5Rf8Qa1", "")
+        End Try
+    End Sub
+
+    Private Sub Donation_btn_Click(sender As Object, e As EventArgs) Handles Donation_btn.Click
+        Donation.Show()
+    End Sub
+
+    Private Sub Helpbtn_Click(sender As Object, e As EventArgs) Handles Helpbtn.Click, Helpbtn2.Click
+        SplashScreen1.Show()
+    End Sub
+
+    Private Sub Premium_Click(sender As Object, e As EventArgs) Handles Premiumbtn.Click, Get_Premium_btn.Click, Get_Premium_btn2.Click, Premium_version_sample_pic_btn.Click, Premium_version_sample_pic2_btn.Click, Trial_label.Click
+        GO_PREMIUM()
+    End Sub
+
+    ' ---- Links ----
+
+    Private Sub OpenLink(url As String)
+        Try
+            Process.Start(url)
+        Catch ex As ComponentModel.Win32Exception
+            ' Mono 6.8 reports a failed shell-execute even when it finds xdg-open; hand it the link.
+            Process.Start("xdg-open", """" & url & """")
+        End Try
+        LogAction("Opened " & url)
+    End Sub
+
+    Private Sub Youtubelink_Click(sender As Object, e As EventArgs) Handles youtubelink.Click
+        OpenLink("https://www.youtube.com/@exampleproduct")
+    End Sub
+
+    Private Sub Blogbtn_Click(sender As Object, e As EventArgs) Handles blogbtn.Click
+        OpenLink("https://status-keeper.example/blog/")
+    End Sub
+
+    Private Sub Facebooklink_Click(sender As Object, e As EventArgs) Handles facebooklink.Click, facebooklink2.Click
+        OpenLink("https://www.facebook.com/profile.php?id=000000000000000")
+    End Sub
+
+    Private Sub Twitterlink_Click(sender As Object, e As EventArgs) Handles Twitterlink.Click, Twitterlink2.Click
+        OpenLink("https://twitter.com/exampleproduct")
+    End Sub
+
+    Private Sub Instagramlink_Click(sender As Object, e As EventArgs) Handles instagramlink.Click, instagramlink2.Click
+        OpenLink("https://www.instagram.com/exampleproduct/")
+    End Sub
+
+    ' ---- Config: every check box, time picker and number box of the window, by name ----
+
+    Private ReadOnly Property ConfigFile As String
+        Get
+            Return IO.Path.Combine(appData, "config.txt")
+        End Get
+    End Property
+
+    Private Iterator Function Settings(parent As Control) As IEnumerable(Of Control)
+        For Each child As Control In parent.Controls
+            If TypeOf child Is CheckBox OrElse TypeOf child Is DateTimePicker OrElse TypeOf child Is NumericUpDown Then Yield child
+            For Each inner In Settings(child)
+                Yield inner
+            Next
+        Next
+    End Function
+
+    Private Sub Saveconfigbtn_Click(sender As Object, e As EventArgs) Handles saveconfigbtn.Click, saveconfig2btn.Click
+        IO.File.WriteAllLines(ConfigFile, Settings(Me).Select(Function(c) c.Name & "=" & SettingValue(c)))
+        saveconfigbtn.Hide()
+        saveconfig2btn.Hide()
+        LogAction("Config saved.")
+    End Sub
+
+    Private Shared Function SettingValue(c As Control) As String
+        If TypeOf c Is CheckBox Then Return CType(c, CheckBox).Checked.ToString()
+        If TypeOf c Is DateTimePicker Then Return CType(c, DateTimePicker).Value.ToString("HH:mm")
+        Return CType(c, NumericUpDown).Value.ToString()
+    End Function
+
+    Private Sub LoadConfig()
+        If Not IO.File.Exists(ConfigFile) Then Return
+        isUpdatingTrackedConfig = True
+        Dim byName = Settings(Me).ToDictionary(Function(c) c.Name)
+        For Each line In IO.File.ReadAllLines(ConfigFile)
+            Dim eq As Integer = line.IndexOf("="c)
+            If eq < 0 OrElse Not byName.ContainsKey(line.Substring(0, eq)) Then Continue For
+            Dim c As Control = byName(line.Substring(0, eq)), value As String = line.Substring(eq + 1)
+            If TypeOf c Is CheckBox Then
+                CType(c, CheckBox).Checked = CBool(value)
+            ElseIf TypeOf c Is DateTimePicker Then
+                CType(c, DateTimePicker).Value = Date.Today.Add(TimeSpan.Parse(value))
+            Else
+                CType(c, NumericUpDown).Value = CDec(value)
+            End If
+        Next
+        isUpdatingTrackedConfig = False
+        LogAction("Config loaded.")
+    End Sub
+
+    Private Sub Delcfgfilebtn_Click(sender As Object, e As EventArgs) Handles delcfgfilebtn.Click
+        IO.File.Delete(ConfigFile)
+        LogAction("Config file deleted.")
+    End Sub
+
+    Private Sub TurnPicker_ValueChanged(sender As Object, e As EventArgs) Handles TurnonPicker1.ValueChanged, TurnoffPicker1.ValueChanged
+        begintime = TurnonPicker1.Value.ToString("HH:mm")
+        endtime = TurnoffPicker1.Value.ToString("HH:mm")
+        isRandomizedTimeSet = False
+        If Not isUpdatingTrackedConfig Then saveconfigbtn.Show()
+    End Sub
+
+    ' ---- Development area (shown only when SplashScreen1 enlarges the window for a listed ID) ----
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        ParkPanels()
+        ShowPanel(LinksutilitiesfreeGroupBox, New Point(218, -2))
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click, Button6.Click
+        ParkPanels()
+        ShowPanel(LinksutilitiespremiumGroupBox, New Point(218, -2))
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        GO_PREMIUM()
+    End Sub
+
+    Private Async Sub Accountypechange_btn_Click(sender As Object, e As EventArgs) Handles accountypechange_btn.Click
+        Await Loginonline()
+        LogAction("Account type from the server: " & Accountype_label.Text & ".")
     End Sub
 End Class

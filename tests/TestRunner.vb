@@ -6,6 +6,9 @@ Imports System.Reflection
 Module TestRunner
     Public ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "helpertests-" & Process.GetCurrentProcess().Id)
     Public Const ServerPrefix As String = "http://127.0.0.1:8791/"
+    Public ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
+    ''' <summary>What the host program and browser stand-ins record (stubs/HostApp).</summary>
+    Public ReadOnly HostLog As String = Path.Combine(Work, "host.log")
     Private server As Process
     ''' <summary>The texts of the message boxes and input boxes closed by AnswerDialogs.</summary>
     Public ReadOnly Dialogs As New List(Of String)
@@ -19,6 +22,8 @@ Module TestRunner
         Environment.SetEnvironmentVariable("LANVEVIO_SERVER", ServerPrefix)
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Work, "config"))
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Work, "local"))
+        Environment.SetEnvironmentVariable("LANVEVIO_HOST_LOG", HostLog)
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(Root, "stubs", "browser") & ":" & Environment.GetEnvironmentVariable("PATH"))
         Dim passed As Integer = 0, failed As Integer = 0
         dialogTimer.Start()
         Try
@@ -39,16 +44,18 @@ Module TestRunner
             Next
         Finally
             StopServer()
+            Directory.Delete(Work, True)
         End Try
         Console.WriteLine(passed & " passed, " & failed & " failed")
         Environment.Exit(If(failed = 0, 0, 1))
     End Sub
 
-    ''' <summary>Closes every open message box or input box and records its text.</summary>
+    ''' <summary>Answers every open message box (OK or Yes) or input box (InputAnswer) and records its text.</summary>
     Private Sub DialogTimer_Tick(sender As Object, e As EventArgs) Handles dialogTimer.Tick
         For Each form In Application.OpenForms.Cast(Of Form)().ToList()
             Dim name As String = form.GetType().Name
-            If name.Contains("MessageBox") OrElse name.Contains("InputBox") Then
+            ' The Visual Basic runtime's input box is a plain Form.
+            If name.Contains("MessageBox") OrElse form.GetType() Is GetType(Form) Then
                 ' Mono's message box draws its text; it keeps it in the field msgbox_text.
                 Dim message = form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Dialogs.Add(form.Text & " " & If(message?.GetValue(form), "") & " " & String.Join(" ", form.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
@@ -76,6 +83,17 @@ Module TestRunner
         If task.IsFaulted Then Throw task.Exception
     End Sub
 
+    ''' <summary>Clicks a control as the user would: its Click event and handlers.</summary>
+    Public Sub ClickOn(control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Waits until the host program and browser stand-ins have recorded the line.</summary>
+    Public Sub WaitForHostLog(line As String)
+        WaitFor(Function() File.Exists(HostLog) AndAlso File.ReadAllLines(HostLog).Contains(line), "the stand-in to record: " & line)
+    End Sub
+
     Public Sub Check(condition As Boolean, what As String)
         If Not condition Then Throw New Exception("Expected: " & what)
     End Sub
@@ -84,10 +102,17 @@ Module TestRunner
     Public Sub StartServer(ParamArray blacklisted As String())
         StopServer()
         Dim data As String = Path.Combine(Work, "data")
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "AccountServer", "data", "product.txt"), Path.Combine(data, "product.txt"), True)
+        File.Copy(Path.Combine(Root, "stubs", "AccountServer", "data", "product.txt"), Path.Combine(data, "product.txt"), True)
         File.WriteAllLines(Path.Combine(data, "blacklist.txt"), blacklisted)
         server = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AccountServer.exe") & """ " & ServerPrefix & " """ & data & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         WaitFor(Function() Ask("ping", "") = "OK", "the account server stand-in")
+    End Sub
+
+    ''' <summary>Starts Helper through login against the stand-in, as a user would.</summary>
+    Public Sub StartOnline()
+        StartServer()
+        login.Show()
+        WaitFor(Function() Helper.Visible, "Helper's window")
     End Sub
 
     Public Sub StopServer()
