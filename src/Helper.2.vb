@@ -766,7 +766,7 @@ Partial Public Class Helper
         ' 
         ' TurnonPicker1
         ' 
-        TurnonPicker1.CustomFormat = "hh:mm"
+        TurnonPicker1.CustomFormat = "HH:mm"
         TurnonPicker1.Format = DateTimePickerFormat.Custom
         TurnonPicker1.ImeMode = ImeMode.NoControl
         TurnonPicker1.Location = New Point(91, 105)
@@ -778,7 +778,7 @@ Partial Public Class Helper
         ' 
         ' TurnoffPicker1
         ' 
-        TurnoffPicker1.CustomFormat = "hh:mm"
+        TurnoffPicker1.CustomFormat = "HH:mm"
         TurnoffPicker1.Format = DateTimePickerFormat.Custom
         TurnoffPicker1.ImeMode = ImeMode.NoControl
         TurnoffPicker1.Location = New Point(91, 132)

@@ -329,7 +329,17 @@ Partial Public Class Helper
         rand = New Random()
         linksPanel = LinksutilitiesfreeGroupBox
         ClientSize = New Size(207, 367)
+        PauseCD.Hide()
+        UnpauseCD.Hide()
         LoadConfig()
+        TeamsonoffTimer.Interval = 1000
+        Timercheck.Interval = 14400000
+        Timer_connection.Interval = 30000
+        RecalculationTimer.Interval = 10000
+        countdownTimerbeginend.Interval = 10000
+        For Each timer In {TeamsonoffTimer, Timercheck, Timer_connection, RecalculationTimer, countdownTimerbeginend, Getpremiumtimeron, Getpremiumtimeroff}
+            timer.Start()
+        Next
     End Sub
 
     ''' <summary>
@@ -376,6 +386,7 @@ Partial Public Class Helper
     ''' </summary>
     Public Async Function Loginonline() As Task
         Dim answer As String
+        If _hwid Is Nothing Then Get_HWID()
         Try
             answer = Await Task.Run(Function() AskServer("account"))
         Catch ex As Exception
@@ -695,5 +706,261 @@ Partial Public Class Helper
     Private Async Sub Accountypechange_btn_Click(sender As Object, e As EventArgs) Handles accountypechange_btn.Click
         Await Loginonline()
         LogAction("Account type from the server: " & Accountype_label.Text & ".")
+    End Sub
+    ' ---- Schedule: Turn On / Turn Off of the ticked programs on the ticked week days ----
+
+    Private nativeUnavailable As Boolean
+
+    Private Iterator Function TickedPrograms() As IEnumerable(Of String)
+        If UseteamsBox.Checked Then Yield teamspath
+        If UsenewteamsBox.Checked Then Yield Newteamspath
+        If UseSkypeBox.Checked Then Yield skypepath
+        If UseZoomBox.Checked Then Yield zoompath
+    End Function
+
+    Private Function IsScheduledDay(day As DayOfWeek) As Boolean
+        Return {SunBox, MonBox, TueBox, WedBox, ThuBox, FriBox, SatBox}(day).Checked
+    End Function
+
+    ''' <summary>
+    ''' A meeting holds the microphone: Windows then keeps LastUsedTimeStop at 0 in the program's
+    ''' microphone consent entry.
+    ''' </summary>
+    Private Shared Function InMeeting(programPath As String) As Boolean
+        Using key = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\CapabilityAccessManager\ConsentStore\microphone\NonPackaged\" & programPath.Replace("\", "#").Replace("/", "#"))
+            Return key IsNot Nothing AndAlso CLng(key.GetValue("LastUsedTimeStart", 0L)) > 0 AndAlso CLng(key.GetValue("LastUsedTimeStop", 1L)) = 0
+        End Using
+    End Function
+
+    Private Sub StartProgram(programPath As String)
+        Try
+            Process.Start(programPath)
+            LogAction("Started " & IO.Path.GetFileNameWithoutExtension(programPath) & ".")
+        Catch ex As ComponentModel.Win32Exception
+            LogError("Could not start " & programPath & ": " & ex.Message, "Tz3Kp9Wd1", "")
+        End Try
+    End Sub
+
+    Private Sub CloseProgram(programPath As String)
+        For Each running In Process.GetProcessesByName(IO.Path.GetFileNameWithoutExtension(programPath))
+            running.Kill()
+            LogAction("Closed " & running.ProcessName & ".")
+        Next
+    End Sub
+
+    Private Sub TeamsonoffTimer_Tick(sender As Object, e As EventArgs) Handles TeamsonoffTimer.Tick
+        For Each program In {(teamspath, inmeetingteams), (Newteamspath, inmeetingnewteams), (skypepath, inmeetingskype), (zoompath, inmeetingzoom)}
+            program.Item2.Visible = InMeeting(program.Item1)
+        Next
+        appstatus.Text = If(Disablebox.Checked, "Disabled", "Active")
+        If Disablebox.Checked Then Return
+        KeepActive()
+        Dim now As String = Date.Now.ToString("HH:mm")
+        Dim onTime As String = If(RandomizeTurnONOFFbox.Checked AndAlso isRandomizedTimeSet, randomizedBeginTime, begintime)
+        Dim offTime As String = If(RandomizeTurnONOFFbox.Checked AndAlso isRandomizedTimeSet, randomizedEndTime, endtime)
+        If now <> onTime Then hasTurnedOn = False
+        If now <> offTime Then hasTurnedOff = False
+        If Not IsScheduledDay(Date.Now.DayOfWeek) Then Return
+        If TurnON.Checked AndAlso now = onTime AndAlso Not hasTurnedOn Then
+            hasTurnedOn = True
+            If awakecomputerbeforeturnonbox.Checked Then SetExecutionState(EXECUTION_STATE.ES_SYSTEM_REQUIRED Or EXECUTION_STATE.ES_DISPLAY_REQUIRED)
+            For Each program In TickedPrograms()
+                StartProgram(program)
+            Next
+        End If
+        If TurnOFF.Checked AndAlso now = offTime AndAlso Not hasTurnedOff Then
+            hasTurnedOff = True
+            For Each program In TickedPrograms()
+                If InMeeting(program) AndAlso Not Forceturnoffcheckbox.Checked Then
+                    LogAction(IO.Path.GetFileNameWithoutExtension(program) & " left open: a meeting is on.")
+                Else
+                    CloseProgram(program)
+                End If
+            Next
+            Try
+                If suspendcomputerturnoffbox.Checked Then Application.SetSuspendState(PowerState.Suspend, False, False)
+            Catch ex As NotImplementedException
+                LogError("The computer could not be suspended: " & ex.Message, "Tz3Kp9Wd2", "")
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the PC from going idle: a one-pixel mouse move after a minute without input, and the
+    ''' execution state that keeps the system (and with Keep Monitor Always Awake, the display) on.
+    ''' </summary>
+    Private Sub KeepActive()
+        Try
+            Dim info As New LASTINPUTINFO With {.cbSize = CUInt(Marshal.SizeOf(GetType(LASTINPUTINFO)))}
+            If GetLastInputInfo(info) AndAlso (CLng(GetTickCount()) - info.dwTime + 4294967296L) Mod 4294967296L > 60000 Then
+                Dim input As New INPUT_TYPE With {.dwType = INPUT_MOUSE}
+                input.mi.dx = 1
+                input.mi.dwFlags = MOUSEEVENTF_MOVE
+                SendInput(1, input, Marshal.SizeOf(input))
+            End If
+        Catch ex As Exception When TypeOf ex Is DllNotFoundException OrElse TypeOf ex Is EntryPointNotFoundException
+            NativeFailed(ex)
+        End Try
+        SetExecutionState(EXECUTION_STATE.ES_SYSTEM_REQUIRED Or If(KeepmonitoraliveafterTurnONbox.Checked, EXECUTION_STATE.ES_DISPLAY_REQUIRED, 0UI))
+    End Sub
+
+    Private Sub SetExecutionState(flags As EXECUTION_STATE)
+        Try
+            currentState = SetThreadExecutionState(EXECUTION_STATE.ES_CONTINUOUS Or flags)
+        Catch ex As Exception When TypeOf ex Is DllNotFoundException OrElse TypeOf ex Is EntryPointNotFoundException
+            NativeFailed(ex)
+        End Try
+    End Sub
+
+    Private Sub NativeFailed(ex As Exception)
+        If nativeUnavailable Then Return
+        nativeUnavailable = True
+        LogError("Windows activity calls are not available here: " & ex.Message, "Nv6Yq2Lc8", "")
+    End Sub
+
+    Private Sub RecalculationTimer_Tick(sender As Object, e As EventArgs) Handles RecalculationTimer.Tick
+        If Not RandomizeTurnONOFFbox.Checked OrElse (isRandomizedTimeSet AndAlso LastRecalculationDate = Date.Today) Then Return
+        randomizedBeginTime = TurnonPicker1.Value.AddMinutes(rand.Next(-10, 11)).ToString("HH:mm")
+        randomizedEndTime = TurnoffPicker1.Value.AddMinutes(rand.Next(-10, 11)).ToString("HH:mm")
+        isRandomizedTimeSet = True
+        LastRecalculationDate = Date.Today
+        LogAction("Randomized times for today: " & randomizedBeginTime & " - " & randomizedEndTime & ".")
+    End Sub
+
+    ''' <summary>
+    ''' The next moment, from now, at the time given on a ticked week day; Nothing when no day is
+    ''' ticked.
+    ''' </summary>
+    Private Function NextOccurrence(time As String) As Date?
+        If time Is Nothing Then Return Nothing
+        For days As Integer = 0 To 7
+            Dim moment As Date = Date.Today.AddDays(days).Add(TimeSpan.Parse(time))
+            If moment > Date.Now AndAlso IsScheduledDay(moment.DayOfWeek) Then Return moment
+        Next
+        Return Nothing
+    End Function
+
+    Private Sub CountdownTimerbeginend_Tick(sender As Object, e As EventArgs) Handles countdownTimerbeginend.Tick
+        Dim opening = If(TurnON.Checked, NextOccurrence(If(RandomizeTurnONOFFbox.Checked AndAlso isRandomizedTimeSet, randomizedBeginTime, begintime)), Nothing)
+        Dim closing = If(TurnOFF.Checked, NextOccurrence(If(RandomizeTurnONOFFbox.Checked AndAlso isRandomizedTimeSet, randomizedEndTime, endtime)), Nothing)
+        countDownTime1 = If(opening, Date.Now) - Date.Now
+        countDownTime2 = If(closing, Date.Now) - Date.Now
+        countDownWatch1.Restart()
+        countDownWatch2 = Stopwatch.StartNew()
+        tmrCountDown2.Enabled = opening.HasValue
+        tmrCountDown3.Enabled = closing.HasValue
+        If Not opening.HasValue Then timelefttolabel.Text = "Opening: not scheduled"
+        If Not closing.HasValue Then timelefttolabel2.Text = "Closing: not scheduled"
+    End Sub
+
+    Private Shared Function Remaining(span As TimeSpan, watch As Stopwatch) As TimeSpan
+        Dim left As TimeSpan = span - watch.Elapsed
+        Return If(left < TimeSpan.Zero, TimeSpan.Zero, left)
+    End Function
+
+    Private Sub TmrCountDown2_Tick(sender As Object, e As EventArgs) Handles tmrCountDown2.Tick
+        timelefttolabel.Text = "Opening in " & Remaining(countDownTime1, countDownWatch1).ToString("d\.hh\:mm\:ss")
+    End Sub
+
+    Private Sub TmrCountDown3_Tick(sender As Object, e As EventArgs) Handles tmrCountDown3.Tick
+        timelefttolabel2.Text = "Closing in " & Remaining(countDownTime2, countDownWatch2).ToString("d\.hh\:mm\:ss")
+    End Sub
+
+    ' ---- Stop Blocking Timer: after hours and minutes, the activity keeping stops ----
+
+    Private Sub StartCD_Click(sender As Object, e As EventArgs) Handles StartCD.Click
+        Hours = CInt(HoursNumericUpDown1.Value)
+        Minutes = CInt(MinutesNumericUpDown1.Value)
+        countDownTime = New TimeSpan(Hours, Minutes, 0)
+        countDownWatch = Stopwatch.StartNew()
+        Disablebox.Checked = False
+        tmrCountDown.Start()
+        PauseCD.Show()
+        UnpauseCD.Hide()
+        LogAction("Blocking timer started: " & countDownTime.ToString("hh\:mm") & ".")
+    End Sub
+
+    Private Sub PauseCD_Click(sender As Object, e As EventArgs) Handles PauseCD.Click
+        countDownWatch?.Stop()
+        PauseCD.Hide()
+        UnpauseCD.Show()
+    End Sub
+
+    Private Sub UnpauseCD_Click(sender As Object, e As EventArgs) Handles UnpauseCD.Click
+        countDownWatch?.Start()
+        UnpauseCD.Hide()
+        PauseCD.Show()
+    End Sub
+
+    Private Sub StopCD_Click(sender As Object, e As EventArgs) Handles StopCD.Click
+        tmrCountDown.Stop()
+        countDownWatch?.Reset()
+        PauseCD.Hide()
+        UnpauseCD.Hide()
+        lblCountdown.Text = ""
+        LogAction("Blocking timer stopped.")
+    End Sub
+
+    Private Sub TmrCountDown_Tick(sender As Object, e As EventArgs) Handles tmrCountDown.Tick
+        Dim left As TimeSpan = Remaining(countDownTime, countDownWatch)
+        lblCountdown.Text = left.ToString("hh\:mm\:ss")
+        If left > TimeSpan.Zero Then Return
+        tmrCountDown.Stop()
+        PauseCD.Hide()
+        UnpauseCD.Hide()
+        Disablebox.Checked = True
+        SetExecutionState(0UI)
+        LogAction("Blocking timer ended: the PC is no longer kept active.")
+    End Sub
+
+    ' ---- Account, network and the Premium gate ----
+
+    Private Async Sub Timercheck_Tick(sender As Object, e As EventArgs) Handles Timercheck.Tick
+        Dim before As String = Accountype_label.Text
+        Await Loginonline()
+        If Accountype_label.Text <> before Then LogAction("Account type changed: " & before & " -> " & Accountype_label.Text & ".")
+    End Sub
+
+    Private Sub Timecheckchanger_Click(sender As Object, e As EventArgs) Handles timecheckchanger.Click
+        Timercheck.Interval = If(Timercheck.Interval = 10000, 14400000, 10000)
+        LogAction("Account check every " & If(Timercheck.Interval = 10000, "10 s", "4 h") & ".")
+    End Sub
+
+    Private Async Sub Timer_connection_Tick(sender As Object, e As EventArgs) Handles Timer_connection.Tick
+        If Disablenetworkcheckbox.Checked Then Return
+        If _hwid Is Nothing Then Get_HWID()
+        Dim online As Boolean = Await Task.Run(Function() IsConnectedToInternet)
+        Network_status_label.Text = If(online, "Online", "Offline")
+        Network_status_label.ForeColor = If(online, Color.Green, Color.Red)
+    End Sub
+
+    ''' <summary>
+    ''' Turn On / Turn Off scheduling is a Premium feature: for any other account the ticks are
+    ''' taken back and the user is pointed to Premium. login stops these timers for premium types.
+    ''' </summary>
+    Private Sub Getpremiumtimer_Tick(sender As Object, e As EventArgs) Handles Getpremiumtimeron.Tick, Getpremiumtimeroff.Tick
+        Dim box As CheckBox = If(sender Is Getpremiumtimeron, TurnON, TurnOFF)
+        If Not box.Checked OrElse {"Freemium", "PermanentPremium"}.Contains(Accountype_label.Text) Then Return
+        box.Checked = False
+        LogAction(box.Text & " is a Premium feature.")
+        GO_PREMIUM()
+    End Sub
+
+    ' ---- App shortcuts ----
+
+    Private Sub Msteams_button_Click(sender As Object, e As EventArgs) Handles Msteams_button.Click
+        StartProgram(teamspath)
+    End Sub
+
+    Private Sub New_Teams_button_Click(sender As Object, e As EventArgs) Handles New_Teams_button.Click
+        StartProgram(Newteamspath)
+    End Sub
+
+    Private Sub MSskipe_button_Click(sender As Object, e As EventArgs) Handles MSskipe_button.Click
+        StartProgram(skypepath)
+    End Sub
+
+    Private Sub Zoom_button_Click(sender As Object, e As EventArgs) Handles Zoom_button.Click
+        StartProgram(zoompath)
     End Sub
 End Class

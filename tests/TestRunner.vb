@@ -20,8 +20,10 @@ Module TestRunner
     Sub Main(args As String())
         Directory.CreateDirectory(Path.Combine(Work, "data"))
         Environment.SetEnvironmentVariable("LANVEVIO_SERVER", ServerPrefix)
-        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Work, "config"))
-        Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Work, "local"))
+        Environment.SetEnvironmentVariable("HOME", Work)
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Work, ".config"))
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Work, ".local", "share"))
+        Directory.SetCurrentDirectory(Work)
         Environment.SetEnvironmentVariable("LANVEVIO_HOST_LOG", HostLog)
         Environment.SetEnvironmentVariable("PATH", Path.Combine(Root, "stubs", "browser") & ":" & Environment.GetEnvironmentVariable("PATH"))
         Dim passed As Integer = 0, failed As Integer = 0
@@ -37,7 +39,7 @@ Module TestRunner
                         Console.WriteLine("PASS " & type.Name & "." & test.Name)
                     Catch ex As TargetInvocationException
                         failed += 1
-                        Console.WriteLine("FAIL " & type.Name & "." & test.Name & ": " & ex.InnerException.ToString())
+                        Console.WriteLine("FAIL " & type.Name & "." & test.Name & ": " & ex.InnerException.ToString() & vbLf & "Helper's log:" & vbLf & Helper.Debugtextbox.Text)
                     End Try
                     ResetForms()
                 Next
@@ -94,16 +96,38 @@ Module TestRunner
         WaitFor(Function() File.Exists(HostLog) AndAlso File.ReadAllLines(HostLog).Contains(line), "the stand-in to record: " & line)
     End Sub
 
+    ''' <summary>Runs one of a form's own event handlers, as its timer or control would.</summary>
+    Public Sub Raise(form As Form, handler As String)
+        form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A private field of Helper, such as the program paths it computes.</summary>
+    Public Function HelperField(name As String) As Object
+        Return GetType(Helper).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Helper)
+    End Function
+
+    ''' <summary>Puts the host program stand-in, bundled as a native program, at the path given.</summary>
+    Public Sub InstallHostProgram(target As String)
+        If File.Exists(target) Then Return
+        Directory.CreateDirectory(Path.GetDirectoryName(target))
+        Dim bundle = Process.Start(New ProcessStartInfo("mkbundle", "--simple --no-config --machine-config /etc/mono/4.5/machine.config -o """ & target & """ """ & Path.Combine(Root, "stubs", "HostApp", "bin", "Debug", "net48", "HostApp.exe") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        bundle.StandardOutput.ReadToEnd()
+        bundle.WaitForExit()
+    End Sub
+
     Public Sub Check(condition As Boolean, what As String)
         If Not condition Then Throw New Exception("Expected: " & what)
     End Sub
 
-    ''' <summary>Starts the account server stand-in, with blacklist.txt holding the given IDs.</summary>
+    ''' <summary>Starts the account server stand-in with no accounts yet and blacklist.txt holding the given IDs.</summary>
     Public Sub StartServer(ParamArray blacklisted As String())
         StopServer()
         Dim data As String = Path.Combine(Work, "data")
         File.Copy(Path.Combine(Root, "stubs", "AccountServer", "data", "product.txt"), Path.Combine(data, "product.txt"), True)
         File.WriteAllLines(Path.Combine(data, "blacklist.txt"), blacklisted)
+        File.Delete(Path.Combine(data, "accounts.txt"))
+        File.Delete(Path.Combine(data, "requests.txt"))
         server = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AccountServer.exe") & """ " & ServerPrefix & " """ & data & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         WaitFor(Function() Ask("ping", "") = "OK", "the account server stand-in")
     End Sub
@@ -134,7 +158,7 @@ Module TestRunner
     ''' <summary>Closes every form, so the next test gets new default instances.</summary>
     Public Sub ResetForms()
         For Each form In Application.OpenForms.Cast(Of Form)().ToList()
-            form.Hide()
+            form.Close()
         Next
         My.Forms.login = Nothing
         My.Forms.Helper = Nothing

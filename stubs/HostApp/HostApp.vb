@@ -1,6 +1,7 @@
 ' Stand-in for the host programs that Helper starts and closes (MS Teams, New MS Teams, Skype,
-' Zoom) and for the browser (xdg-open). Copied to the paths Helper computes, it writes
-' "start <name>" to its log and stays running until it is closed; with --open, as stubs/bin/xdg-open,
+' Zoom) and for the browser (xdg-open). Bundled by mkbundle into a native program at each path
+' Helper computes (so that its process has that program's name), it writes "start <name>" to its
+' log and stays running until it is closed; with --open, as stubs/browser/xdg-open,
 ' it writes "open <address>" and ends. The log is LANVEVIO_HOST_LOG, default lanvevio-host.log in
 ' the temporary folder.
 Module HostApp
@@ -10,7 +11,7 @@ Module HostApp
             File.AppendAllText(log, "open " & String.Join(" ", args.Skip(1)) & vbLf)
             Return
         End If
-        File.AppendAllText(log, "start " & Path.GetFileNameWithoutExtension(Reflection.Assembly.GetEntryAssembly().Location) & vbLf)
+        File.AppendAllText(log, "start " & Path.GetFileNameWithoutExtension(Process.GetCurrentProcess().ProcessName) & vbLf)
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
     End Sub
 End Module
