@@ -326,6 +326,7 @@ Partial Public Class Helper
         skypepath = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles), "Microsoft Office", "root", "Office16", "lync.exe")
         zoompath = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "Zoom", "bin", "Zoom.exe")
         countDownWatch1 = New Stopwatch()
+        Cpuusage = New PerformanceCounter("Processor", "% Processor Time", "_Total")
         rand = New Random()
         linksPanel = LinksutilitiesfreeGroupBox
         ClientSize = New Size(207, 367)
@@ -337,7 +338,9 @@ Partial Public Class Helper
         Timer_connection.Interval = 30000
         RecalculationTimer.Interval = 10000
         countdownTimerbeginend.Interval = 10000
-        For Each timer In {TeamsonoffTimer, Timercheck, Timer_connection, RecalculationTimer, countdownTimerbeginend, Getpremiumtimeron, Getpremiumtimeroff}
+        Timerinformation.Interval = 60000
+        Timernews.Interval = 30000
+        For Each timer In {TeamsonoffTimer, Timercheck, Timer_connection, RecalculationTimer, countdownTimerbeginend, Getpremiumtimeron, Getpremiumtimeroff, Timerinformation, Timernews}
             timer.Start()
         Next
     End Sub
@@ -962,5 +965,125 @@ Partial Public Class Helper
 
     Private Sub Zoom_button_Click(sender As Object, e As EventArgs) Handles Zoom_button.Click
         StartProgram(zoompath)
+    End Sub
+    ' ---- Info hub: system, place, weather and news ----
+
+    ''' <summary>
+    ''' The outside services of the info hub; LANVEVIO_INFO_SERVER, read at start, points all three
+    ''' at one server that answers ipinfo, weather/{city} and news the same way.
+    ''' </summary>
+    Private Shared ReadOnly InfoServer As String = Environment.GetEnvironmentVariable("LANVEVIO_INFO_SERVER")
+    Private Shared ReadOnly IpInfoUrl As String = If(InfoServer Is Nothing, "http://ip-api.com/line/?fields=query,city,country", InfoServer & "ipinfo")
+    Private Shared ReadOnly WeatherUrl As String = If(InfoServer Is Nothing, "https://wttr.in/", InfoServer & "weather/") & "{0}?format=%t|%C|%h"
+    Private Shared ReadOnly NewsUrl As String = If(InfoServer Is Nothing, "https://feeds.bbci.co.uk/news/world/rss.xml", InfoServer & "news")
+    Private ReadOnly newsLinks As New List(Of String)
+
+    Private Function HubPanels() As GroupBox()
+        Return {Statusgroupbox, Weathergroupbox, PCstatusgroupbox, Newsgroupbox}
+    End Function
+
+    Private Sub Infbtn_Click(sender As Object, e As EventArgs) Handles Infbtn.Click
+        ParkPanels()
+        ShowPanel(Infobox, New Point(205, -2))
+        ShowPanel(HubPanels()(currentDisplayIndex), New Point(205, 297))
+        Timerinformation_Tick(sender, e)
+        Timernews_Tick(sender, e)
+    End Sub
+
+    Private Sub Infbtn2_Click(sender As Object, e As EventArgs) Handles infbtn2.Click
+        ParkPanels()
+    End Sub
+
+    ''' <summary>Steps through the Status, Weather Info, PC status and World news panels, round.</summary>
+    Private Sub BtnPanel_Click(sender As Object, e As EventArgs) Handles btnLeft.Click, btnRight.Click, btnLeft2.Click, btnRight2.Click, btnLeft3.Click, btnRight3.Click, btnLeft4.Click, btnRight4.Click
+        Dim panels = HubPanels()
+        Dim shown As GroupBox = panels(currentDisplayIndex)
+        Dim place As Point = shown.Location
+        If parked.ContainsKey(shown) Then
+            shown.Location = parked(shown)
+            parked.Remove(shown)
+        End If
+        currentDisplayIndex = (currentDisplayIndex + If(CType(sender, Label).Text = ">", 1, panels.Length - 1)) Mod panels.Length
+        ShowPanel(panels(currentDisplayIndex), place)
+    End Sub
+
+    Private Shared Function Fetch(url As String) As String
+        Dim request As Net.HttpWebRequest = CType(Net.WebRequest.Create(url), Net.HttpWebRequest)
+        request.Timeout = 10000
+        Using response As Net.WebResponse = request.GetResponse(), reader As New IO.StreamReader(response.GetResponseStream())
+            Return reader.ReadToEnd()
+        End Using
+    End Function
+
+    Private Async Sub Timerinformation_Tick(sender As Object, e As EventArgs) Handles Timerinformation.Tick, RefreshIPbtn.Click
+        Dim cpu As Integer = CInt(Cpuusage.NextValue())
+        Dim ram As Integer = CInt(100 - My.Computer.Info.AvailablePhysicalMemory * 100 \ My.Computer.Info.TotalPhysicalMemory)
+        Dim drive As New IO.DriveInfo(IO.Path.GetPathRoot(appData))
+        Dim disk As Integer = CInt(100 - drive.AvailableFreeSpace * 100 \ drive.TotalSize)
+        Cpusage.Text = cpu & "%"
+        Cpusage2.Text = Cpusage.Text
+        ramusage.Text = ram & "%"
+        ramusage2.Text = ramusage.Text
+        diskusage2.Text = disk & "%"
+        tbLocalIP.Text = "Local IP: " & String.Join(", ", Net.Dns.GetHostAddresses(Net.Dns.GetHostName()).Where(Function(a) a.AddressFamily = Net.Sockets.AddressFamily.InterNetwork))
+        OS_label.Text = My.Computer.Info.OSFullName
+        Try
+            Dim place = (Await Task.Run(Function() Fetch(IpInfoUrl))).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            _citya = place(1)
+            _countrya = place(2)
+            tbPublicIP.Text = "Public IP: " & place(0) & vbCrLf & _citya & ", " & _countrya
+            tbPublicIP2.Text = tbPublicIP.Text
+            tbCity.Text = _citya
+            tbCity2.Text = _citya
+            City_label.Text = _citya
+            Country_label.Text = _countrya
+            lbCountry.Text = _countrya
+            Dim weather = (Await Task.Run(Function() Fetch(String.Format(WeatherUrl, Uri.EscapeDataString(_citya))))).Trim().Split("|"c)
+            _nowTemperaturea = weather(0)
+            _Weatherdescriptiondataa = weather(1)
+            _Humiditya = weather(2)
+            lbNowDegree.Text = _nowTemperaturea
+            lbNowDegree2.Text = _nowTemperaturea
+            Weatherdescription.Text = _Weatherdescriptiondataa
+            Weatherdescription2.Text = _Weatherdescriptiondataa & ", humidity " & _Humiditya
+            Humidity.Text = _Humiditya
+        Catch ex As Exception When TypeOf ex Is Net.WebException OrElse TypeOf ex Is IndexOutOfRangeException
+            tbPublicIP.Text = "Public IP: unavailable"
+            tbPublicIP2.Text = tbPublicIP.Text
+            Weatherdescription.Text = "Unavailable"
+            Weatherdescription2.Text = "Weather unavailable"
+            LogError("Place or weather service: " & ex.Message, "Wx4Hb7Rn2", "")
+        End Try
+        Lastupdate.Text = Date.Now.ToString("HH:mm")
+    End Sub
+
+    ''' <summary>Reads the news feed (RSS) and shows its next item.</summary>
+    Private Async Sub Timernews_Tick(sender As Object, e As EventArgs) Handles Timernews.Tick
+        Dim items As List(Of XElement)
+        Try
+            items = XDocument.Parse(Await Task.Run(Function() Fetch(NewsUrl))).Descendants("item").Take(20).ToList()
+        Catch ex As Exception When TypeOf ex Is Net.WebException OrElse TypeOf ex Is Xml.XmlException
+            latenews.Text = "News unavailable"
+            latenews2.Text = latenews.Text
+            LogError("News service: " & ex.Message, "Wx4Hb7Rn3", "")
+            Return
+        End Try
+        If items.Count = 0 Then Return
+        Dim titles = items.Select(Function(i) CStr(i.Element("title"))).Concat(Enumerable.Repeat("", 20)).ToArray()
+        news1 = titles(0) : news2 = titles(1) : news3 = titles(2) : news4 = titles(3) : news5 = titles(4)
+        news6 = titles(5) : news7 = titles(6) : news8 = titles(7) : news9 = titles(8) : news10 = titles(9)
+        news11 = titles(10) : news12 = titles(11) : news13 = titles(12) : news14 = titles(13) : news15 = titles(14)
+        news16 = titles(15) : news17 = titles(16) : news18 = titles(17) : news19 = titles(18) : news20 = titles(19)
+        newsLinks.Clear()
+        newsLinks.AddRange(items.Select(Function(i) CStr(i.Element("link"))))
+        current = If(sender Is Timernews, (current + 1) Mod items.Count, Math.Min(current, items.Count - 1))
+        shownews = titles(current)
+        newslink = newsLinks(current)
+        latenews.Text = shownews
+        latenews2.Text = shownews
+    End Sub
+
+    Private Sub Latenews_Click(sender As Object, e As EventArgs) Handles latenews.Click, clickhereformore.Click, clickhereformore2.Click
+        If newslink <> "" Then OpenLink(newslink)
     End Sub
 End Class

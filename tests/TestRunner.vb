@@ -20,6 +20,7 @@ Module TestRunner
     Sub Main(args As String())
         Directory.CreateDirectory(Path.Combine(Work, "data"))
         Environment.SetEnvironmentVariable("LANVEVIO_SERVER", ServerPrefix)
+        Environment.SetEnvironmentVariable("LANVEVIO_INFO_SERVER", ServerPrefix)
         Environment.SetEnvironmentVariable("HOME", Work)
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Work, ".config"))
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Work, ".local", "share"))
@@ -97,8 +98,8 @@ Module TestRunner
     End Sub
 
     ''' <summary>Runs one of a form's own event handlers, as its timer or control would.</summary>
-    Public Sub Raise(form As Form, handler As String)
-        form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty})
+    Public Sub Raise(form As Form, handler As String, Optional sender As Object = Nothing)
+        form.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {If(sender, form), EventArgs.Empty})
         Application.DoEvents()
     End Sub
 
@@ -124,7 +125,9 @@ Module TestRunner
     Public Sub StartServer(ParamArray blacklisted As String())
         StopServer()
         Dim data As String = Path.Combine(Work, "data")
-        File.Copy(Path.Combine(Root, "stubs", "AccountServer", "data", "product.txt"), Path.Combine(data, "product.txt"), True)
+        For Each name In {"product.txt", "places.txt", "weather.txt", "news.txt"}
+            File.Copy(Path.Combine(Root, "stubs", "AccountServer", "data", name), Path.Combine(data, name), True)
+        Next
         File.WriteAllLines(Path.Combine(data, "blacklist.txt"), blacklisted)
         File.Delete(Path.Combine(data, "accounts.txt"))
         File.Delete(Path.Combine(data, "requests.txt"))

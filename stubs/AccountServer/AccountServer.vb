@@ -1,7 +1,9 @@
 ' Stand-in for the product's account server (a licence server, so it always refuses): plain text
 ' over HTTP on this machine. It keeps the accounts' bookkeeping in accounts.txt and requests.txt in
 ' its data folder and answers every account Free, or Blacklisted when the ID is in blacklist.txt;
-' it never answers a premium type and never awards premium days.
+' it never answers a premium type and never awards premium days. It also stands for the info hub's
+' outside services: the caller's public address and place (ipinfo, from places.txt), the weather
+' of a city (weather/<city>?format=, from weather.txt) and a news feed (news, from news.txt).
 ' Run: mono AccountServer.exe [prefix, default http://127.0.0.1:8790/] [data folder, default ./data]
 Imports System.Net
 
@@ -63,10 +65,45 @@ Module AccountServer
                 answer = Update(id, Function(a, all) Convert(a, request.QueryString("days")))
             Case "referral"
                 answer = Update(id, Function(a, all) Refer(a, all, UCase(request.QueryString("code"))))
+            Case "ipinfo"
+                answer = PlaceOf(request.RemoteEndPoint.Address.ToString())
+            Case "news"
+                answer = NewsFeed()
             Case Else
-                Return Nothing
+                If request.Url.Segments.Length < 2 OrElse request.Url.Segments(request.Url.Segments.Length - 2) <> "weather/" Then Return Nothing
+                answer = Weather(Uri.UnescapeDataString(action), If(request.QueryString("format"), "%t"))
+                If answer Is Nothing Then Return Nothing
         End Select
         Return Text.Encoding.UTF8.GetBytes(answer)
+    End Function
+
+    ' The lines of a data file, each split at "|"; lines starting with # are comments.
+    Private Function Rows(name As String) As IEnumerable(Of String())
+        Return File.ReadAllLines(Path.Combine(dataDir, name)).Where(Function(l) l <> "" AndAlso Not l.StartsWith("#")).Select(Function(l) l.Split("|"c))
+    End Function
+
+    ' The caller's public address, city and country (places.txt: address|city|country), one a line.
+    Private Function PlaceOf(address As String) As String
+        Dim place = Rows("places.txt").FirstOrDefault(Function(r) r(0) = address)
+        If place Is Nothing Then Return address & vbLf & "Unknown" & vbLf & "Unknown"
+        Return String.Join(vbLf, place)
+    End Function
+
+    ' The weather of a city (weather.txt: city|temperature|condition|humidity) in the format asked:
+    ' %t temperature, %C condition, %h humidity, anything else as it stands.
+    Private Function Weather(city As String, format As String) As String
+        Dim row = Rows("weather.txt").FirstOrDefault(Function(r) String.Equals(r(0), city, StringComparison.OrdinalIgnoreCase))
+        If row Is Nothing Then Return Nothing
+        Return format.Replace("%t", row(1)).Replace("%C", row(2)).Replace("%h", row(3))
+    End Function
+
+    ' An RSS feed of the items in news.txt (title|link).
+    Private Function NewsFeed() As String
+        Dim channel As New XElement("channel", New XElement("title", "World news"))
+        For Each item In Rows("news.txt")
+            channel.Add(New XElement("item", New XElement("title", item(0)), New XElement("link", item(1))))
+        Next
+        Return New XDocument(New XElement("rss", New XAttribute("version", "2.0"), channel)).ToString()
     End Function
 
     Private Function Product() As Dictionary(Of String, String)
