@@ -1086,4 +1086,21 @@ Partial Public Class Helper
     Private Sub Latenews_Click(sender As Object, e As EventArgs) Handles latenews.Click, clickhereformore.Click, clickhereformore2.Click
         If newslink <> "" Then OpenLink(newslink)
     End Sub
+    ' ---- Updates ----
+
+    ''' <summary>
+    ''' Starts Updater.exe, beside Helper, with Helper's own path, and ends Helper so that the updater
+    ''' can replace it.
+    ''' </summary>
+    Private Sub Checkupdatesbtn_Click(sender As Object, e As EventArgs) Handles Checkupdatesbtn.Click, Newversionnotify.Click
+        Try
+            Process.Start(IO.Path.Combine(IO.Path.GetDirectoryName(exePath), "Updater.exe"), """" & exePath & """")
+        Catch ex As ComponentModel.Win32Exception
+            LogError("The updater could not be started: " & ex.Message, "Up8Vd5Mx1", "")
+            Return
+        End Try
+        LogAction("Updater started.")
+        NotifyIcon1.Visible = False
+        Application.Exit()
+    End Sub
 End Class

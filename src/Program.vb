@@ -4,7 +4,7 @@ Imports System.Net.Http
 Imports System.Threading
 
 Module Program
-    Private ReadOnly DownloadUrl As String = "https://downloads.example/lanvevio/Helper.exe"
+    Private ReadOnly DownloadUrl As String = If(Environment.GetEnvironmentVariable("LANVEVIO_UPDATE_URL"), "https://downloads.example/lanvevio/Helper.exe")
     Private Const MaxWaitSeconds As Integer = 30
     Private Const MaxRetries As Integer = 3
 

@@ -3,7 +3,8 @@
 ' its data folder and answers every account Free, or Blacklisted when the ID is in blacklist.txt;
 ' it never answers a premium type and never awards premium days. It also stands for the info hub's
 ' outside services: the caller's public address and place (ipinfo, from places.txt), the weather
-' of a city (weather/<city>?format=, from weather.txt) and a news feed (news, from news.txt).
+' of a city (weather/<city>?format=, from weather.txt) and a news feed (news, from news.txt); and
+' it serves the latest Helper build, Helper.exe in its data folder, for the Updater.
 ' Run: mono AccountServer.exe [prefix, default http://127.0.0.1:8790/] [data folder, default ./data]
 Imports System.Net
 
@@ -69,6 +70,9 @@ Module AccountServer
                 answer = PlaceOf(request.RemoteEndPoint.Address.ToString())
             Case "news"
                 answer = NewsFeed()
+            Case "Helper.exe"
+                ' The latest Helper build, for the Updater.
+                Return File.ReadAllBytes(Path.Combine(dataDir, "Helper.exe"))
             Case Else
                 If request.Url.Segments.Length < 2 OrElse request.Url.Segments(request.Url.Segments.Length - 2) <> "weather/" Then Return Nothing
                 answer = Weather(Uri.UnescapeDataString(action), If(request.QueryString("format"), "%t"))
