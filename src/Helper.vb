@@ -332,6 +332,8 @@ Partial Public Class Helper
         ClientSize = New Size(207, 367)
         PauseCD.Hide()
         UnpauseCD.Hide()
+        ' The designer stacks the progress bar over "Info Hub >>".
+        Infbtn.BringToFront()
         LoadConfig()
         TeamsonoffTimer.Interval = 1000
         Timercheck.Interval = 14400000
@@ -443,6 +445,8 @@ Partial Public Class Helper
         End If
         Dim web As Version = Nothing, local As Version = Nothing
         If Version.TryParse(Getversionbox.Text.TrimStart("V"c, "v"c), web) AndAlso Version.TryParse(Versaolabel.Text.TrimStart("V"c, "v"c), local) AndAlso web > local Then
+            ' login parks the label out of view at start; it comes back to its place in the bar.
+            Newversionnotify.Location = New Point(64, 35)
             Newversionnotify.Show()
             LogAction("New version available: " & Getversionbox.Text & ".")
         Else

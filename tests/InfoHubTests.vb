@@ -6,6 +6,7 @@ Namespace Tests
         Public Sub Hub_shows_system_place_weather_and_news_from_the_services()
             StartServer()
             Helper.Show()
+            Check(Helper.scheduleGroupBox.Controls.GetChildIndex(Helper.Infbtn) < Helper.scheduleGroupBox.Controls.GetChildIndex(Helper.ProgressBar1), "Info Hub >> in front of the progress bar")
             ClickOn(Helper.Infbtn)
             Check(Helper.Infobox.Location = New Point(205, -2) AndAlso Helper.Statusgroupbox.Location = New Point(205, 297) AndAlso Helper.ClientSize.Width >= Helper.Infobox.Right, "the hub and the Status panel beside the bar")
             WaitFor(Function() Helper.Weatherdescription.Text = "Partly cloudy" AndAlso Helper.latenews.Text <> "Latest News", "place, weather and news")

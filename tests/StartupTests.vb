@@ -33,7 +33,7 @@ Namespace Tests
             login.Show()
             WaitFor(Function() Helper.Visible, "Helper's window")
             Check(Not Application.OpenForms.OfType(Of ShowTrialPopup)().Any(Function(f) f.Visible), "no trial popup")
-            Check(Helper.Newversionnotify.Visible, "the New Version label")
+            Check(Helper.Newversionnotify.Visible AndAlso Helper.GroupBox1.ClientRectangle.Contains(Helper.Newversionnotify.Bounds), "the New Version label in the bar")
         End Sub
 
         Public Sub Blacklisted_ID_gets_the_contact_prompt_with_the_ID()
