@@ -360,6 +360,7 @@ Partial Public Class Helper
             _hwid = String.Concat(sha.ComputeHash(System.Text.Encoding.UTF8.GetBytes(source.ToString())).Select(Function(b) b.ToString("X2")))
         End Using
         gethwid.Text = _hwid
+        registerkeytxt.Text = _hwid
         Return _hwid
     End Function
 

@@ -33,7 +33,7 @@ Namespace Tests
             ClickOn(Helper.Donation_btn)
             Check(Donation.Visible AndAlso Donation.RichTextBox1.Text.Length > 100, "Donation with this month's message")
             Helper.Helpbtn.PerformClick()
-            Check(SplashScreen1.Visible AndAlso SplashScreen1.Affiliate_textbox.Text.Contains(Helper.affiliate_code.Text), "About with the referral line")
+            Check(SplashScreen1.Visible AndAlso SplashScreen1.Affiliate_textbox.Text.Contains(Helper.affiliate_code.Text) AndAlso SplashScreen1.Natidcontacts.Text.Contains(Helper._hwid), "About with the referral line and the ID")
             Helper.Premiumbtn.PerformClick()
             Dim popup = Application.OpenForms.OfType(Of ShowTrialPopup)().Last()
             Check(popup.btnYes.Text = "Limited Time Plan" AndAlso popup.txtMessage.Text.Contains("20€ for lifetime"), "the plans popup")
