@@ -5,13 +5,15 @@ Namespace Tests
     ''' <summary>The schedule, the blocking timer, the account and network timers, the shortcuts.</summary>
     Public Class ScheduleTests
 
-        Private Shared Sub PremiumSchedule(onTime As Date, offTime As Date)
+        ''' <summary>Turn On at the time given, or now (well inside a minute); Turn Off at offTime.</summary>
+        Private Shared Sub PremiumSchedule(offTime As Date, Optional onTime As Date? = Nothing)
+            WaitFor(Function() Date.Now.Second < 50, "a time well inside the minute", 15)
             ' login stops the Premium gate once an account is premium.
             Helper.Getpremiumtimeron.Stop()
             Helper.Getpremiumtimeroff.Stop()
             Helper.UseteamsBox.Checked = True
             Helper.UseZoomBox.Checked = True
-            Helper.TurnonPicker1.Value = onTime
+            Helper.TurnonPicker1.Value = If(onTime, Date.Now)
             Helper.TurnoffPicker1.Value = offTime
             Helper.TurnON.Checked = True
             Helper.TurnOFF.Checked = True
@@ -24,7 +26,7 @@ Namespace Tests
         Public Sub Nothing_opens_on_a_day_that_is_not_ticked()
             StopServer()
             InstallHostProgram(HelperField("teamspath"))
-            PremiumSchedule(Date.Now, Date.Now.AddHours(2))
+            PremiumSchedule(Date.Now.AddHours(2))
             Threading.Thread.Sleep(1500)
             WaitFor(Function() Helper.appstatus.Text = "Active", "a schedule tick")
             Check(Not Running(HelperField("teamspath")), "Teams not started")
@@ -38,7 +40,7 @@ Namespace Tests
             InstallHostProgram(zoom)
             Dim days = {Helper.SunBox, Helper.MonBox, Helper.TueBox, Helper.WedBox, Helper.ThuBox, Helper.FriBox, Helper.SatBox}
             days(Date.Now.DayOfWeek).Checked = True
-            PremiumSchedule(Date.Now, Date.Now.AddHours(2))
+            PremiumSchedule(Date.Now.AddHours(2))
             WaitForHostLog("start Teams")
             WaitForHostLog("start Zoom")
             Check(Not File.ReadAllLines(HostLog).Contains("start ms-teams"), "New Teams, not ticked, not started")
@@ -51,8 +53,7 @@ Namespace Tests
             Check(Running(zoom) AndAlso Helper.inmeetingzoom.Visible, "Zoom left open in its meeting")
             Helper.Forceturnoffcheckbox.Checked = True
             Helper.TurnoffPicker1.Value = Date.Now.AddHours(3)
-            Threading.Thread.Sleep(1200)
-            Application.DoEvents()
+            WaitFor(Function() Not CBool(HelperField("hasTurnedOff")), "the Turn Off time passed")
             Helper.TurnoffPicker1.Value = Date.Now
             WaitFor(Function() Not Running(zoom), "Zoom closed when forced")
         End Sub
@@ -121,7 +122,7 @@ Namespace Tests
         Public Sub Status_shows_time_left_and_randomized_times_stay_within_ten_minutes()
             StopServer()
             Helper.MonBox.Checked = True
-            PremiumSchedule(Date.Today.AddHours(9), Date.Today.AddHours(17))
+            PremiumSchedule(Date.Today.AddHours(17), Date.Today.AddHours(9))
             Raise(Helper, "CountdownTimerbeginend_Tick")
             WaitFor(Function() Helper.timelefttolabel.Text.StartsWith("Opening in ") AndAlso Helper.timelefttolabel2.Text.StartsWith("Closing in "), "time left")
             Helper.RandomizeTurnONOFFbox.Checked = True

@@ -47,6 +47,10 @@ Module TestRunner
             Next
         Finally
             StopServer()
+            ' The host program stand-ins that the tests started run from the work folder.
+            For Each started In Process.GetProcesses().Where(Function(p) File.Exists("/proc/" & p.Id & "/cmdline") AndAlso File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains(Work) AndAlso p.Id <> Process.GetCurrentProcess().Id)
+                started.Kill()
+            Next
             Directory.Delete(Work, True)
         End Try
         Console.WriteLine(passed & " passed, " & failed & " failed")
