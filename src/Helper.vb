@@ -305,6 +305,7 @@ Partial Public Class Helper
         ES_AWAYMODE_REQUIRED = &H40UI
         ES_CONTINUOUS = &H80000000UI
     End Enum
+
     ''' <summary>
     ''' The account server's address; LANVEVIO_SERVER, read at start, points it elsewhere (a test
     ''' server on this machine).
