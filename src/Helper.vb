@@ -369,7 +369,14 @@ Partial Public Class Helper
     ''' Sends one request to the account server and returns its plain-text answer.
     ''' </summary>
     Private Function AskServer(action As String, Optional query As String = "", Optional timeoutMs As Integer = 10000) As String
-        Dim request As Net.HttpWebRequest = CType(Net.WebRequest.Create(ServerUrl & action & "?id=" & Uri.EscapeDataString(If(_hwid, Get_HWID())) & query), Net.HttpWebRequest)
+        Return Fetch(ServerUrl & action & "?id=" & Uri.EscapeDataString(If(_hwid, Get_HWID())) & query, timeoutMs)
+    End Function
+
+    ''' <summary>
+    ''' Gets a plain-text answer over HTTP.
+    ''' </summary>
+    Private Shared Function Fetch(url As String, Optional timeoutMs As Integer = 10000) As String
+        Dim request As Net.HttpWebRequest = CType(Net.WebRequest.Create(url), Net.HttpWebRequest)
         request.Timeout = timeoutMs
         Using response As Net.WebResponse = request.GetResponse(), reader As New IO.StreamReader(response.GetResponseStream())
             Return reader.ReadToEnd()
@@ -1012,14 +1019,6 @@ Partial Public Class Helper
         currentDisplayIndex = (currentDisplayIndex + If(CType(sender, Label).Text = ">", 1, panels.Length - 1)) Mod panels.Length
         ShowPanel(panels(currentDisplayIndex), place)
     End Sub
-
-    Private Shared Function Fetch(url As String) As String
-        Dim request As Net.HttpWebRequest = CType(Net.WebRequest.Create(url), Net.HttpWebRequest)
-        request.Timeout = 10000
-        Using response As Net.WebResponse = request.GetResponse(), reader As New IO.StreamReader(response.GetResponseStream())
-            Return reader.ReadToEnd()
-        End Using
-    End Function
 
     Private Async Sub Timerinformation_Tick(sender As Object, e As EventArgs) Handles Timerinformation.Tick, RefreshIPbtn.Click
         Dim cpu As Integer = CInt(Cpuusage.NextValue())
