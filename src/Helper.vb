@@ -764,6 +764,19 @@ Partial Public Class Helper
         Next
     End Sub
 
+    ' The Turn On / Turn Off times in force: today's randomized ones when Randomize is ticked.
+    Private ReadOnly Property ScheduledOnTime As String
+        Get
+            Return If(RandomizeTurnONOFFbox.Checked AndAlso isRandomizedTimeSet, randomizedBeginTime, begintime)
+        End Get
+    End Property
+
+    Private ReadOnly Property ScheduledOffTime As String
+        Get
+            Return If(RandomizeTurnONOFFbox.Checked AndAlso isRandomizedTimeSet, randomizedEndTime, endtime)
+        End Get
+    End Property
+
     Private Sub TeamsonoffTimer_Tick(sender As Object, e As EventArgs) Handles TeamsonoffTimer.Tick
         For Each program In {(teamspath, inmeetingteams), (Newteamspath, inmeetingnewteams), (skypepath, inmeetingskype), (zoompath, inmeetingzoom)}
             program.Item2.Visible = InMeeting(program.Item1)
@@ -772,8 +785,7 @@ Partial Public Class Helper
         If Disablebox.Checked Then Return
         KeepActive()
         Dim now As String = Date.Now.ToString("HH:mm")
-        Dim onTime As String = If(RandomizeTurnONOFFbox.Checked AndAlso isRandomizedTimeSet, randomizedBeginTime, begintime)
-        Dim offTime As String = If(RandomizeTurnONOFFbox.Checked AndAlso isRandomizedTimeSet, randomizedEndTime, endtime)
+        Dim onTime As String = ScheduledOnTime, offTime As String = ScheduledOffTime
         If now <> onTime Then hasTurnedOn = False
         If now <> offTime Then hasTurnedOff = False
         If Not IsScheduledDay(Date.Now.DayOfWeek) Then Return
@@ -857,8 +869,8 @@ Partial Public Class Helper
     End Function
 
     Private Sub CountdownTimerbeginend_Tick(sender As Object, e As EventArgs) Handles countdownTimerbeginend.Tick
-        Dim opening = If(TurnON.Checked, NextOccurrence(If(RandomizeTurnONOFFbox.Checked AndAlso isRandomizedTimeSet, randomizedBeginTime, begintime)), Nothing)
-        Dim closing = If(TurnOFF.Checked, NextOccurrence(If(RandomizeTurnONOFFbox.Checked AndAlso isRandomizedTimeSet, randomizedEndTime, endtime)), Nothing)
+        Dim opening = If(TurnON.Checked, NextOccurrence(ScheduledOnTime), Nothing)
+        Dim closing = If(TurnOFF.Checked, NextOccurrence(ScheduledOffTime), Nothing)
         countDownTime1 = If(opening, Date.Now) - Date.Now
         countDownTime2 = If(closing, Date.Now) - Date.Now
         countDownWatch1.Restart()
