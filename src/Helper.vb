@@ -611,7 +611,7 @@ Partial Public Class Helper
 
     ' ---- Links ----
 
-    Private Sub OpenLink(url As String)
+    Public Sub OpenLink(url As String)
         Try
             Process.Start(url)
         Catch ex As ComponentModel.Win32Exception

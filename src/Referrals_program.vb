@@ -120,7 +120,7 @@ vbCrLf & _
     Public Sub Facebooklink_Click(sender As Object, e As EventArgs) Handles facebooklink.Click
         ' Facebook receives no text through the link, so the example is shown in Examples for the
         ' user to copy.
-        System.Diagnostics.Process.Start("https://www.facebook.com/profile.php?id=100000000000001")
+        Helper.OpenLink("https://www.facebook.com/profile.php?id=100000000000001")
         Dim currentTime As DateTime = DateTime.Now
         ' "mm" always gives two digits, and Substring(1, 1) takes the units digit of the minute.
         ' For example, 10:37 gives "7". This picks one of the prepared texts, and every digit 0–9
@@ -158,28 +158,28 @@ vbCrLf & _
                 ' The intent link carries the message pre-encoded, with %0D as a line break. The
                 ' referral code is inserted as it stands, so it must contain only characters that
                 ' are valid in a URL.
-                System.Diagnostics.Process.Start("https://twitter.com/intent/tweet?text=With%20%23valrinex%2C%20your%20%23MicrosoftTeams%20will%20always%20be%20in%20Available%20mode%21%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%2015%20Premium%20days")
+                Helper.OpenLink("https://twitter.com/intent/tweet?text=With%20%23valrinex%2C%20your%20%23MicrosoftTeams%20will%20always%20be%20in%20Available%20mode%21%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%2015%20Premium%20days")
             Case "2"
-                System.Diagnostics.Process.Start("https://twitter.com/intent/tweet?text=Get%20%23MicrosoftTeams%20always%20Available%20with%20%23valrinex%21%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%2015%20Premium%20days")
+                Helper.OpenLink("https://twitter.com/intent/tweet?text=Get%20%23MicrosoftTeams%20always%20Available%20with%20%23valrinex%21%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%2015%20Premium%20days")
             Case "3"
-                System.Diagnostics.Process.Start("https://twitter.com/intent/tweet?text=%23Valrinex%20is%20a%20new%20way%20to%20make%20%23MicrosoftTeams%20always%20Available%21%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%2015%20Premium%20days")
+                Helper.OpenLink("https://twitter.com/intent/tweet?text=%23Valrinex%20is%20a%20new%20way%20to%20make%20%23MicrosoftTeams%20always%20Available%21%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%2015%20Premium%20days")
             Case "4"
-                System.Diagnostics.Process.Start("https://twitter.com/intent/tweet?text=With%20%23Valrinex%20you%20can%20work%20from%20anywhere%20without%20worrying%20if%20%23microsoftteams%20is%20in%20Available%21%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%205%20Premium%20days")
+                Helper.OpenLink("https://twitter.com/intent/tweet?text=With%20%23Valrinex%20you%20can%20work%20from%20anywhere%20without%20worrying%20if%20%23microsoftteams%20is%20in%20Available%21%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%205%20Premium%20days")
             Case "5"
-                System.Diagnostics.Process.Start("https://twitter.com/intent/tweet?text=What%20if%20I%20don%27t%20open%20%23microsoftteams%20during%20working%20hours%3F%20You%20don%27t%20need%20to%20think%20about%20that%20anymore%21%20%23valrinex%20will%20Open%20and%20Close%20the%20program%20%23microsoftteams%20for%20u%21%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%2015%20Premium%20days")
+                Helper.OpenLink("https://twitter.com/intent/tweet?text=What%20if%20I%20don%27t%20open%20%23microsoftteams%20during%20working%20hours%3F%20You%20don%27t%20need%20to%20think%20about%20that%20anymore%21%20%23valrinex%20will%20Open%20and%20Close%20the%20program%20%23microsoftteams%20for%20u%21%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%2015%20Premium%20days")
             Case "6"
-                System.Diagnostics.Process.Start("https://twitter.com/intent/tweet?text=How%20to%20increase%20productivity%20in%20your%20life%3F%20Get%20%23Valrinex%21%20It%20will%20open%20and%20close%20%23microsoftteams%20for%20you%2C%20so%20you%20can%20be%20more%20productive%20outside%20of%20your%20computer%21%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%2015%20Premium%20days")
+                Helper.OpenLink("https://twitter.com/intent/tweet?text=How%20to%20increase%20productivity%20in%20your%20life%3F%20Get%20%23Valrinex%21%20It%20will%20open%20and%20close%20%23microsoftteams%20for%20you%2C%20so%20you%20can%20be%20more%20productive%20outside%20of%20your%20computer%21%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%2015%20Premium%20days")
             Case "7", "9"
-                System.Diagnostics.Process.Start("https://twitter.com/intent/tweet?text=%23Valrinex%20is%20a%20FREE%20and%20powerful%20automation%20to%20make%20%23MicrosoftTeams%20Always%20Available%21%20It%20opens%20and%20closes%20%23microsofteams%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%2015%20Premium%20days%21")
+                Helper.OpenLink("https://twitter.com/intent/tweet?text=%23Valrinex%20is%20a%20FREE%20and%20powerful%20automation%20to%20make%20%23MicrosoftTeams%20Always%20Available%21%20It%20opens%20and%20closes%20%23microsofteams%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%2015%20Premium%20days%21")
             Case "8", "0"
-                System.Diagnostics.Process.Start("https://twitter.com/intent/tweet?text=With%20%23Valrinex%20you%20don%27t%20need%20to%20get%20up%20early%20to%20open%20your%20%23micrososftteams%21%20Plus%2C%20it%20checks%20if%20you%20are%20in%20a%20meeting%20before%20closing%20time%21%20%23micrososftteams%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%2015%20Premium%20days")
+                Helper.OpenLink("https://twitter.com/intent/tweet?text=With%20%23Valrinex%20you%20don%27t%20need%20to%20get%20up%20early%20to%20open%20your%20%23micrososftteams%21%20Plus%2C%20it%20checks%20if%20you%20are%20in%20a%20meeting%20before%20closing%20time%21%20%23micrososftteams%0DDownload%20at%20&url=https%3A%2F%2Fstatus-keeper.example%20FREE%20version%20and%20enter%20my%20code%20" & Affiliate_code_textbox.Text & "%20to%20get%2015%20Premium%20days")
         End Select
 
     End Sub
 
     Private Sub Instagramlink_Click(sender As Object, e As EventArgs) Handles instagramlink.Click
 
-        System.Diagnostics.Process.Start("https://www.instagram.com/example_account/")
+        Helper.OpenLink("https://www.instagram.com/example_account/")
 
         Dim currentTime As DateTime = DateTime.Now
         Dim secondDigit As String = currentTime.ToString("mm").Substring(1, 1)
@@ -239,12 +239,12 @@ vbCrLf & _
         Dim y As String = Helper._hwid
         ' The machine id travels in the donation's custom field. EscapeDataString stops characters
         ' such as & or = from splitting the query.
-        Process.Start(x & "&custom=" & Uri.EscapeDataString(y))
+        Helper.OpenLink(x & "&custom=" & Uri.EscapeDataString(y))
     End Sub
     Private Sub buylifetimepremium_Click(sender As Object, e As EventArgs) Handles buylifetimepremium.Click
         Dim x As String = "https://www.paypal.com/donate/?hosted_button_id=YOUR_LIFETIME_BUTTON_ID"
         Dim y As String = Helper._hwid
-        Process.Start(x & "&custom=" & Uri.EscapeDataString(y))
+        Helper.OpenLink(x & "&custom=" & Uri.EscapeDataString(y))
     End Sub
 
     Private Sub shareemail_btn_Click(sender As Object, e As EventArgs) Handles shareemail_btn.Click
@@ -282,7 +282,7 @@ vbCrLf & _
     End Sub
 
     Private Sub Checkourguidebtn_Click(sender As Object, e As EventArgs) Handles Checkourguidebtn.Click
-        System.Diagnostics.Process.Start("https://status-keeper.example/blog/How-to-use-referral-program.html")
+        Helper.OpenLink("https://status-keeper.example/blog/How-to-use-referral-program.html")
     End Sub
 
     Private Sub GroupBox2_Enter(sender As Object, e As EventArgs) Handles GroupBox2.Enter

@@ -25,7 +25,7 @@ Public Class ShowTrialPopup
             Dim customTag As String = "custom=" & Uri.EscapeDataString(hwidValue)
 
             ' Open the payment page with the updated custom tag
-            Process.Start(paymentLink & "&" & customTag)
+            Helper.OpenLink(paymentLink & "&" & customTag)
 
             ' Interval is in milliseconds, so 30000 polls every 30 seconds while the payment page
             ' is open.
@@ -39,7 +39,7 @@ Public Class ShowTrialPopup
             DialogResult = DialogResult.Yes
             Me.Hide()
         ElseIf btnYes.Text = "Access Website" Then
-            Process.Start("https://premium-app.example/Offline/")
+            Helper.OpenLink("https://premium-app.example/Offline/")
             ' This branch does not hide the form; setting DialogResult closes it only when it was
             ' shown modally.
             DialogResult = DialogResult.Yes
@@ -60,7 +60,7 @@ Public Class ShowTrialPopup
             Dim customTag As String = "custom=" & Uri.EscapeDataString(hwidValue)
 
             ' Open the payment page with the updated custom tag
-            Process.Start(paymentLink & "&" & customTag)
+            Helper.OpenLink(paymentLink & "&" & customTag)
 
             login.atimer.Interval = 30000 ' Set the interval for the check timer
             login.atimer.Start() ' Start the check timer

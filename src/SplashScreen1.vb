@@ -47,26 +47,26 @@ Public NotInheritable Class SplashScreen1
     End Sub
 
     Private Sub Facebooklink_Click(sender As Object, e As EventArgs) Handles facebooklink.Click
-        ' On .NET Framework, Process.Start with a URL opens the default browser through the shell.
-        System.Diagnostics.Process.Start("https://www.facebook.com/profile.php?id=000000000000000")
+        ' Helper.OpenLink opens the address in the default browser.
+        Helper.OpenLink("https://www.facebook.com/profile.php?id=000000000000000")
     End Sub
 
     Private Sub Twitterlink_Click(sender As Object, e As EventArgs) Handles Twitterlink.Click
-        System.Diagnostics.Process.Start("https://twitter.com/exampleproduct")
+        Helper.OpenLink("https://twitter.com/exampleproduct")
     End Sub
 
     Private Sub Instagramlink_Click(sender As Object, e As EventArgs) Handles instagramlink.Click
-        System.Diagnostics.Process.Start("https://www.instagram.com/exampleproduct/")
+        Helper.OpenLink("https://www.instagram.com/exampleproduct/")
     End Sub
 
     Private Sub Mainpage_btn_Click(sender As Object, e As EventArgs) Handles Mainpage_btn.Click
-        System.Diagnostics.Process.Start("https://product.example/")
+        Helper.OpenLink("https://product.example/")
     End Sub
 
     Private Sub Donation_btn_Click(sender As Object, e As EventArgs) Handles Donation_btn.Click
         Dim valrinexDonation As String = "https://www.paypal.com/donate/?hosted_button_id=YOUR_BUTTON_ID"
         Dim username = Helper._hwid
         Dim tempValue = System.Uri.EscapeDataString("Thankyou")
-        System.Diagnostics.Process.Start(valrinexDonation & "&custom=" & tempValue)
+        Helper.OpenLink(valrinexDonation & "&custom=" & tempValue)
     End Sub
 End Class

@@ -8,7 +8,7 @@ Public Class login
     ''' Counts elapsedTimeTimer ticks. The tenth tick stops the online re-check timer and this
     ''' timer, and resets the counter to 0 so a later Atimer_Tick can start the cycle again.
     ''' </summary>
-    Private Sub ElapsedTimeTimer_Tick(sender As Object, e As EventArgs)
+    Private Sub ElapsedTimeTimer_Tick(sender As Object, e As EventArgs) Handles elapsedTimeTimer.Tick
         elapsedTimeCounter += 1
         If elapsedTimeCounter >= 10 Then
             atimer.Stop()

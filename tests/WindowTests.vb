@@ -30,6 +30,9 @@ Namespace Tests
             StartOnline()
             ClickOn(Helper.Referals_btn)
             Check(Referrals_program.Visible AndAlso Referrals_program.RichTextBox1.Text.Contains("9€ for 1 year") AndAlso Referrals_program.Affiliate_code_textbox.Text.Length = 13, "Referrals with the server's prices and the code")
+            ClickOn(Referrals_program.facebooklink)
+            WaitForHostLog("open https://www.facebook.com/profile.php?id=100000000000001")
+            Check(Referrals_program.Examples.Text.Contains("enter my code"), "the example to share")
             ClickOn(Helper.Donation_btn)
             Check(Donation.Visible AndAlso Donation.RichTextBox1.Text.Length > 100, "Donation with this month's message")
             Helper.Helpbtn.PerformClick()
@@ -56,6 +59,19 @@ Namespace Tests
             WaitForHostLog("open https://www.youtube.com/@exampleproduct")
             ClickOn(Helper.facebooklink2)
             WaitForHostLog("open https://www.facebook.com/profile.php?id=000000000000000")
+            ClickOn(SplashScreen1.Mainpage_btn)
+            WaitForHostLog("open https://product.example/")
+        End Sub
+
+        Public Sub Plan_button_opens_the_payment_page_and_rechecks_the_account_for_a_while()
+            StartOnline()
+            Helper.Premiumbtn.PerformClick()
+            Dim popup = Application.OpenForms.OfType(Of ShowTrialPopup)().Last()
+            ClickOn(popup.btnNo)
+            WaitForHostLog("open https://www.paypal.com/donate/?hosted_button_id=LIFETIME_PLAN_BUTTON_ID&custom=" & Helper._hwid)
+            Check(Not popup.Visible AndAlso login.atimer.Enabled, "the popup hidden and the re-check started")
+            login.atimer.Interval = 1000
+            WaitFor(Function() Not login.atimer.Enabled, "the re-check to end")
         End Sub
 
         Public Sub Config_is_saved_loaded_by_a_new_window_and_deleted()
