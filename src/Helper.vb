@@ -778,7 +778,8 @@ Partial Public Class Helper
     End Property
 
     Private Sub TeamsonoffTimer_Tick(sender As Object, e As EventArgs) Handles TeamsonoffTimer.Tick
-        For Each program In {(teamspath, inmeetingteams), (Newteamspath, inmeetingnewteams), (skypepath, inmeetingskype), (zoompath, inmeetingzoom)}
+        ' Each program with the label on its row: the Zoom row's is inmeetingskype.
+        For Each program In {(teamspath, inmeetingteams), (Newteamspath, inmeetingnewteams), (skypepath, inmeetingzoom), (zoompath, inmeetingskype)}
             program.Item2.Visible = InMeeting(program.Item1)
         Next
         appstatus.Text = If(Disablebox.Checked, "Disabled", "Active")
@@ -963,12 +964,12 @@ Partial Public Class Helper
     End Sub
 
     ''' <summary>
-    ''' Turn On / Turn Off scheduling is a Premium feature: for any other account the ticks are
-    ''' taken back and the user is pointed to Premium. login stops these timers for premium types.
+    ''' Turn On / Turn Off scheduling is a Premium feature: once the account is known to be Free the
+    ''' ticks are taken back and the user is pointed to Premium. login stops these timers for premium types.
     ''' </summary>
     Private Sub Getpremiumtimer_Tick(sender As Object, e As EventArgs) Handles Getpremiumtimeron.Tick, Getpremiumtimeroff.Tick
         Dim box As CheckBox = If(sender Is Getpremiumtimeron, TurnON, TurnOFF)
-        If Not box.Checked OrElse {"Freemium", "PermanentPremium"}.Contains(Accountype_label.Text) Then Return
+        If Not box.Checked OrElse Accountype_label.Text <> "Free" Then Return
         box.Checked = False
         LogAction(box.Text & " is a Premium feature.")
         GO_PREMIUM()
@@ -1044,6 +1045,7 @@ Partial Public Class Helper
         diskusage2.Text = disk & "%"
         tbLocalIP.Text = "Local IP: " & String.Join(", ", Net.Dns.GetHostAddresses(Net.Dns.GetHostName()).Where(Function(a) a.AddressFamily = Net.Sockets.AddressFamily.InterNetwork))
         OS_label.Text = My.Computer.Info.OSFullName
+        Dim placeShown As Boolean = False
         Try
             Dim place = (Await Task.Run(Function() Fetch(IpInfoUrl))).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
             _citya = place(1)
@@ -1055,6 +1057,7 @@ Partial Public Class Helper
             City_label.Text = _citya
             Country_label.Text = _countrya
             lbCountry.Text = _countrya
+            placeShown = True
             Dim weather = (Await Task.Run(Function() Fetch(String.Format(WeatherUrl, Uri.EscapeDataString(_citya))))).Trim().Split("|"c)
             _nowTemperaturea = weather(0)
             _Weatherdescriptiondataa = weather(1)
@@ -1065,8 +1068,13 @@ Partial Public Class Helper
             Weatherdescription2.Text = _Weatherdescriptiondataa & ", humidity " & _Humiditya
             Humidity.Text = _Humiditya
         Catch ex As Exception When TypeOf ex Is Net.WebException OrElse TypeOf ex Is IndexOutOfRangeException
-            tbPublicIP.Text = "Public IP: unavailable"
-            tbPublicIP2.Text = tbPublicIP.Text
+            If Not placeShown Then
+                tbPublicIP.Text = "Public IP: unavailable"
+                tbPublicIP2.Text = tbPublicIP.Text
+            End If
+            lbNowDegree.Text = ""
+            lbNowDegree2.Text = ""
+            Humidity.Text = ""
             Weatherdescription.Text = "Unavailable"
             Weatherdescription2.Text = "Weather unavailable"
             LogError("Place or weather service: " & ex.Message, "Wx4Hb7Rn2", "")

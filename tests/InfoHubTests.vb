@@ -32,8 +32,13 @@ Namespace Tests
         End Sub
 
         Public Sub Services_that_do_not_answer_are_shown_as_unavailable()
-            StopServer()
+            StartServer()
+            File.WriteAllText(Path.Combine(Work, "data", "weather.txt"), "")
             Helper.Show()
+            ClickOn(Helper.RefreshIPbtn)
+            WaitFor(Function() Helper.Weatherdescription2.Text = "Weather unavailable", "the weather unavailable")
+            Check(Helper.tbPublicIP.Text.Contains("Lisbon, Portugal") AndAlso Helper.lbNowDegree.Text = "", "the place kept, no temperature")
+            StopServer()
             ClickOn(Helper.RefreshIPbtn)
             WaitFor(Function() Helper.tbPublicIP.Text = "Public IP: unavailable", "the place unavailable")
             Raise(Helper, "Timernews_Tick")

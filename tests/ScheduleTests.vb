@@ -44,25 +44,29 @@ Namespace Tests
             WaitForHostLog("start Teams")
             WaitForHostLog("start Zoom")
             Check(Not File.ReadAllLines(HostLog).Contains("start ms-teams"), "New Teams, not ticked, not started")
-            Using key = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\CapabilityAccessManager\ConsentStore\microphone\NonPackaged\" & zoom.Replace("/", "#"))
+            Dim meeting As String = "Software\Microsoft\Windows\CurrentVersion\CapabilityAccessManager\ConsentStore\microphone\NonPackaged\" & zoom.Replace("/", "#")
+            Using key = Registry.CurrentUser.CreateSubKey(meeting)
                 key.SetValue("LastUsedTimeStart", 133000000000000000L, RegistryValueKind.QWord)
                 key.SetValue("LastUsedTimeStop", 0L, RegistryValueKind.QWord)
             End Using
             Helper.TurnoffPicker1.Value = Date.Now
             WaitFor(Function() Not Running(teams), "Teams closed")
-            Check(Running(zoom) AndAlso Helper.inmeetingzoom.Visible, "Zoom left open in its meeting")
+            Check(Running(zoom) AndAlso Helper.inmeetingskype.Visible AndAlso Not Helper.inmeetingzoom.Visible, "Zoom left open in its meeting, marked on its row")
             Helper.Forceturnoffcheckbox.Checked = True
             Helper.TurnoffPicker1.Value = Date.Now.AddHours(3)
             WaitFor(Function() Not CBool(HelperField("hasTurnedOff")), "the Turn Off time passed")
             Helper.TurnoffPicker1.Value = Date.Now
             WaitFor(Function() Not Running(zoom), "Zoom closed when forced")
+            Registry.CurrentUser.DeleteSubKeyTree(meeting)
         End Sub
 
-        Public Sub Turn_On_is_Premium_for_a_Free_account()
+        Public Sub Turn_On_waits_for_the_account_and_is_Premium_for_a_Free_account()
             StopServer()
+            Helper.TurnON.Checked = True
+            Raise(Helper, "Getpremiumtimer_Tick", Helper.Getpremiumtimeron)
+            Check(Helper.TurnON.Checked, "kept while the account is not known yet")
             login.Show()
             WaitFor(Function() Helper.Visible, "Helper's window")
-            Helper.TurnON.Checked = True
             WaitFor(Function() Not Helper.TurnON.Checked, "Turn On unticked")
             Check(Application.OpenForms.OfType(Of ShowTrialPopup)().Any(), "the Premium popup")
         End Sub
@@ -110,6 +114,7 @@ Namespace Tests
             StopServer()
             InstallHostProgram(HelperField("zoompath"))
             Helper.Show()
+            File.Delete(HostLog)
             Helper.Zoom_button.PerformClick()
             WaitForHostLog("start Zoom")
             Helper.MSskipe_button.PerformClick()
