@@ -262,6 +262,8 @@ Partial Public Class Helper
     Dim Registeredby As String
     Dim referral_code As String
     Private extradays As String
+    Private prices As String()
+    Private newuserdays As String
     Private email As String
 
     Private components As System.ComponentModel.IContainer
@@ -433,11 +435,8 @@ Partial Public Class Helper
         trialonlydays.Text = value("premiumdays")
         Trial_label.Text = value("premiumdays") & " days left"
         Getversionbox.Text = value("version")
-        Referrals_program.price1 = value("price1")
-        Referrals_program.price2 = value("price2")
-        Referrals_program.price3 = value("price3")
-        Referrals_program.extradays = extradays
-        Referrals_program.totalnewuser = value("newuserdays")
+        prices = {value("price1"), value("price2"), value("price3")}
+        newuserdays = value("newuserdays")
         If {"Free", "Freemium", "PermanentPremium"}.Contains(Accountype_label.Text) Then UpdateInterface(Accountype_label.Text)
     End Function
 
@@ -527,7 +526,22 @@ Partial Public Class Helper
         Register("referral", "&code=" & Uri.EscapeDataString(code), "Referral code")
     End Sub
 
+    ''' <summary>
+    ''' Hands the account's prices and days to the referral program's default instance, where the
+    ''' plans popup and the referral program read them; closing that form drops them. Before the
+    ''' first account check there is nothing to hand, and that form can't be made yet.
+    ''' </summary>
+    Private Sub HandAccountValues()
+        If newuserdays Is Nothing Then Return
+        Referrals_program.price1 = prices(0)
+        Referrals_program.price2 = prices(1)
+        Referrals_program.price3 = prices(2)
+        Referrals_program.extradays = extradays
+        Referrals_program.totalnewuser = newuserdays
+    End Sub
+
     Public Sub GO_PREMIUM()
+        HandAccountValues()
         Dim popup As New ShowTrialPopup(If(Network_status_label.Text = "Offline", "offline", "True"))
         popup.Show()
     End Sub
@@ -590,6 +604,7 @@ Partial Public Class Helper
 
     Private Sub Referals_btn_Click(sender As Object, e As EventArgs) Handles Referals_btn.Click
         Try
+            HandAccountValues()
             Referrals_program.Show()
         Catch ex As InvalidOperationException
             ' The form reads the points as a number, which only an account check fills in.

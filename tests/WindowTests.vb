@@ -45,6 +45,16 @@ Namespace Tests
             Check(Application.OpenForms.OfType(Of ShowTrialPopup)().Last().btnYes.Text = "Access Website", "the offline popup")
         End Sub
 
+        Public Sub Prices_and_days_stay_after_the_referral_program_is_closed()
+            StartOnline()
+            ClickOn(Helper.Referals_btn)
+            ClickOn(Referrals_program.close_btn)
+            Helper.Premiumbtn.PerformClick()
+            Check(Application.OpenForms.OfType(Of ShowTrialPopup)().Last().txtMessage.Text.Contains("5€ for 6 months"), "the prices in the plans")
+            ClickOn(Helper.Referals_btn)
+            Check(Referrals_program.RichTextBox1.Text.Contains("receive 5 extra days") AndAlso Referrals_program.RichTextBox1.Text.Contains("get 15 days"), "the days in the referral program")
+        End Sub
+
         Public Sub Referrals_program_offline_is_logged_not_shown()
             StopServer()
             login.Show()
