@@ -103,11 +103,12 @@ Module Program
                 ' Small delay to ensure file system releases the lock
                 Thread.Sleep(500)
 
-                ' Replace the old file with the new one
+                ' Replace the old file with the new one in one step, so a failure leaves the old file
                 If File.Exists(appPath) Then
-                    File.Delete(appPath)
+                    File.Replace(tempPath, appPath, Nothing)
+                Else
+                    File.Move(tempPath, appPath)
                 End If
-                File.Move(tempPath, appPath)
                 Console.WriteLine("  Update installed successfully!")
             Catch ex As Exception
                 Console.WriteLine($"  Error replacing file: {ex.Message}")

@@ -336,6 +336,9 @@ Public Class login
             End If
 
         Catch ex As InvalidOperationException
+            Loadingbox.Hide()
+            register.Show()
+            registerkeytxt.Show()
             MessageBox.Show("A problem occurred. Please contact support.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -346,7 +349,7 @@ Public Class login
 
     ''' <summary>
     ''' LoginAsync is awaited inside the Try, so any exception it does not catch is logged here
-    ''' instead of escaping the Async Sub.
+    ''' instead of escaping the Async Sub, and the form is left with the ID box and Copy ID button.
     ''' </summary>
     Private Async Sub ATWlogin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -371,6 +374,11 @@ Public Class login
         Catch ex As Exception
             ' Log any errors that occur.
             Helper.LogError("Error on loading app: " & ex.Message, "U8hLm2n6xT7bCfKpM", "")
+            Loadingbox.Hide()
+            registerkeytxt.Text = Helper._hwid
+            register.Show()
+            registerkeytxt.Show()
+            MessageBox.Show("A problem occurred. Please contact support.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -68,6 +68,16 @@ Namespace Tests
             End Try
         End Sub
 
+        Public Sub Failed_start_leaves_the_ID_box_and_Copy_ID()
+            StartServer()
+            Dim product = Path.Combine(Work, "data", "product.txt")
+            File.WriteAllText(product, File.ReadAllText(product).Replace("extradays=5", "extradays=99999999999"))
+            login.Show()
+            WaitFor(Function() Dialogs.Any(Function(d) d.Contains("A problem occurred")), "the error message")
+            Check(login.register.Visible AndAlso login.registerkeytxt.Visible AndAlso Not login.Loadingbox.Visible, "Copy ID and the ID box instead of the loading box")
+            Check(login.registerkeytxt.Text = Helper.Get_HWID(), "the ID in the box")
+        End Sub
+
         Public Sub ID_is_128_upper_case_hex_and_stable()
             Dim id As String = Helper.Get_HWID()
             Check(Text.RegularExpressions.Regex.IsMatch(id, "^[0-9A-F]{128}$"), "128 upper-case hex characters, got " & id)
