@@ -58,8 +58,8 @@ Partial Class Helper
     Friend WithEvents SunBox As CheckBox
     Friend WithEvents FriBox As CheckBox
     Friend WithEvents Programtousebox As GroupBox
-    Friend WithEvents inmeetingzoom As Label
     Friend WithEvents inmeetingskype As Label
+    Friend WithEvents inmeetingzoom As Label
     Friend WithEvents inmeetingteams As Label
     Friend WithEvents UseZoomBox As CheckBox
     Friend WithEvents UseSkypeBox As CheckBox

@@ -72,14 +72,14 @@ Partial Public Class Helper
         SunBox = New CheckBox()
         FriBox = New CheckBox()
         Programtousebox = New GroupBox()
-        inmeetingskype = New Label()
+        inmeetingzoom = New Label()
         inmeetingnewteams = New Label()
         inmeetingteams = New Label()
         FlowLayoutPanel5 = New FlowLayoutPanel()
         UseteamsBox = New CheckBox()
         UsenewteamsBox = New CheckBox()
         UseZoomBox = New CheckBox()
-        inmeetingzoom = New Label()
+        inmeetingskype = New Label()
         UseSkypeBox = New CheckBox()
         saveconfigbtn = New Label()
         ProgressBar1 = New ProgressBar()
@@ -940,7 +940,7 @@ Partial Public Class Helper
         ' Programtousebox
         ' 
         Programtousebox.BackColor = Color.Transparent
-        Programtousebox.Controls.Add(inmeetingskype)
+        Programtousebox.Controls.Add(inmeetingzoom)
         Programtousebox.Controls.Add(inmeetingnewteams)
         Programtousebox.Controls.Add(inmeetingteams)
         Programtousebox.Controls.Add(FlowLayoutPanel5)
@@ -952,17 +952,17 @@ Partial Public Class Helper
         Programtousebox.TabStop = False
         Programtousebox.Text = "Program to use"
         ' 
-        ' inmeetingskype
+        ' inmeetingzoom
         ' 
-        inmeetingskype.AutoSize = True
-        inmeetingskype.Font = New Font("Microsoft Sans Serif", 8.25F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
-        inmeetingskype.ForeColor = Color.Crimson
-        inmeetingskype.Location = New Point(120, 49)
-        inmeetingskype.Margin = New Padding(0)
-        inmeetingskype.Name = "inmeetingskype"
-        inmeetingskype.Size = New Size(65, 13)
-        inmeetingskype.TabIndex = 56
-        inmeetingskype.Text = "🎙Meeting"
+        inmeetingzoom.AutoSize = True
+        inmeetingzoom.Font = New Font("Microsoft Sans Serif", 8.25F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
+        inmeetingzoom.ForeColor = Color.Crimson
+        inmeetingzoom.Location = New Point(120, 49)
+        inmeetingzoom.Margin = New Padding(0)
+        inmeetingzoom.Name = "inmeetingzoom"
+        inmeetingzoom.Size = New Size(65, 13)
+        inmeetingzoom.TabIndex = 56
+        inmeetingzoom.Text = "🎙Meeting"
         ' 
         ' inmeetingnewteams
         ' 
@@ -1038,17 +1038,17 @@ Partial Public Class Helper
         UseZoomBox.Text = "Zoom"
         UseZoomBox.UseVisualStyleBackColor = False
         ' 
-        ' inmeetingzoom
+        ' inmeetingskype
         ' 
-        inmeetingzoom.AutoSize = True
-        inmeetingzoom.Font = New Font("Microsoft Sans Serif", 8.25F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
-        inmeetingzoom.ForeColor = Color.Crimson
-        inmeetingzoom.Location = New Point(1031, 264)
-        inmeetingzoom.Margin = New Padding(0)
-        inmeetingzoom.Name = "inmeetingzoom"
-        inmeetingzoom.Size = New Size(65, 13)
-        inmeetingzoom.TabIndex = 57
-        inmeetingzoom.Text = "🎙Meeting"
+        inmeetingskype.AutoSize = True
+        inmeetingskype.Font = New Font("Microsoft Sans Serif", 8.25F, FontStyle.Bold, GraphicsUnit.Point, CByte(0))
+        inmeetingskype.ForeColor = Color.Crimson
+        inmeetingskype.Location = New Point(1031, 264)
+        inmeetingskype.Margin = New Padding(0)
+        inmeetingskype.Name = "inmeetingskype"
+        inmeetingskype.Size = New Size(65, 13)
+        inmeetingskype.TabIndex = 57
+        inmeetingskype.Text = "🎙Meeting"
         ' 
         ' UseSkypeBox
         ' 
@@ -3092,7 +3092,7 @@ Partial Public Class Helper
         ClientSize = New Size(207, 67)
         ContextMenuStrip = ContextMenuStrip1
         Controls.Add(TextBox2)
-        Controls.Add(inmeetingzoom)
+        Controls.Add(inmeetingskype)
         Controls.Add(UseSkypeBox)
         Controls.Add(LinksutilitiespremiumGroupBox)
         Controls.Add(Button6)

@@ -793,8 +793,8 @@ Partial Public Class Helper
     End Property
 
     Private Sub TeamsonoffTimer_Tick(sender As Object, e As EventArgs) Handles TeamsonoffTimer.Tick
-        ' Each program with the label on its row: the Zoom row's is inmeetingskype.
-        For Each program In {(teamspath, inmeetingteams), (Newteamspath, inmeetingnewteams), (skypepath, inmeetingzoom), (zoompath, inmeetingskype)}
+        ' Each program with the meeting mark on its row.
+        For Each program In {(teamspath, inmeetingteams), (Newteamspath, inmeetingnewteams), (skypepath, inmeetingskype), (zoompath, inmeetingzoom)}
             program.Item2.Visible = InMeeting(program.Item1)
         Next
         appstatus.Text = If(Disablebox.Checked, "Disabled", "Active")

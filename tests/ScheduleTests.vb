@@ -51,7 +51,7 @@ Namespace Tests
             End Using
             Helper.TurnoffPicker1.Value = Date.Now
             WaitFor(Function() Not Running(teams), "Teams closed")
-            Check(Running(zoom) AndAlso Helper.inmeetingskype.Visible AndAlso Not Helper.inmeetingzoom.Visible, "Zoom left open in its meeting, marked on its row")
+            Check(Running(zoom) AndAlso Helper.inmeetingzoom.Visible AndAlso Not Helper.inmeetingskype.Visible, "Zoom left open in its meeting, marked on its row")
             Helper.Forceturnoffcheckbox.Checked = True
             Helper.TurnoffPicker1.Value = Date.Now.AddHours(3)
             WaitFor(Function() Not CBool(HelperField("hasTurnedOff")), "the Turn Off time passed")
