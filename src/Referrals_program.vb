@@ -42,11 +42,9 @@ vbCrLf & _
         Affiliate_code_textbox.Text = Helper.Affiliate_code_textbox.Text
         affiliate_points2.Text = Helper.affiliate_points2.Text
 
-        Dim x As String = Helper.affiliate_points2.Text
-
         ' Caps the selectable days at the balance. The label text is converted to Decimal
         ' implicitly, so it must hold a number or this line throws.
-        NumericUpDown1.Maximum = x
+        NumericUpDown1.Maximum = Helper.affiliate_points2.Text
 
         ' This compares the label text exactly, so the redeem controls are hidden only when it
         ' reads "0".
@@ -121,11 +119,10 @@ vbCrLf & _
         ' Facebook receives no text through the link, so the example is shown in Examples for the
         ' user to copy.
         Helper.OpenLink("https://www.facebook.com/profile.php?id=100000000000001")
-        Dim currentTime As DateTime = DateTime.Now
         ' "mm" always gives two digits, and Substring(1, 1) takes the units digit of the minute.
         ' For example, 10:37 gives "7". This picks one of the prepared texts, and every digit 0–9
         ' has a case.
-        Dim secondDigit As String = currentTime.ToString("mm").Substring(1, 1)
+        Dim secondDigit As String = DateTime.Now.ToString("mm").Substring(1, 1)
 
         Select Case secondDigit
             Case "1"
@@ -150,8 +147,7 @@ vbCrLf & _
     End Sub
 
     Private Sub Twitterlink_Click(sender As Object, e As EventArgs) Handles Twitterlink.Click
-        Dim currentTime As DateTime = DateTime.Now
-        Dim secondDigit As String = currentTime.ToString("mm").Substring(1, 1)
+        Dim secondDigit As String = DateTime.Now.ToString("mm").Substring(1, 1)
 
         Select Case secondDigit
             Case "1"
@@ -181,8 +177,7 @@ vbCrLf & _
 
         Helper.OpenLink("https://www.instagram.com/example_account/")
 
-        Dim currentTime As DateTime = DateTime.Now
-        Dim secondDigit As String = currentTime.ToString("mm").Substring(1, 1)
+        Dim secondDigit As String = DateTime.Now.ToString("mm").Substring(1, 1)
 
         Select Case secondDigit
             Case "1"
@@ -235,16 +230,14 @@ vbCrLf & _
     End Sub
 
     Private Sub buypremiumpoints_Click(sender As Object, e As EventArgs) Handles buypremiumpoints.Click
-        Dim x As String = "https://www.paypal.com/donate/?hosted_button_id=YOUR_MONTHLY_BUTTON_ID"
-        Dim y As String = Helper._hwid
+        Dim paymentLink As String = "https://www.paypal.com/donate/?hosted_button_id=YOUR_MONTHLY_BUTTON_ID"
         ' The machine id travels in the donation's custom field. EscapeDataString stops characters
         ' such as & or = from splitting the query.
-        Helper.OpenLink(x & "&custom=" & Uri.EscapeDataString(y))
+        Helper.OpenLink(paymentLink & "&custom=" & Uri.EscapeDataString(Helper._hwid))
     End Sub
     Private Sub buylifetimepremium_Click(sender As Object, e As EventArgs) Handles buylifetimepremium.Click
-        Dim x As String = "https://www.paypal.com/donate/?hosted_button_id=YOUR_LIFETIME_BUTTON_ID"
-        Dim y As String = Helper._hwid
-        Helper.OpenLink(x & "&custom=" & Uri.EscapeDataString(y))
+        Dim paymentLink As String = "https://www.paypal.com/donate/?hosted_button_id=YOUR_LIFETIME_BUTTON_ID"
+        Helper.OpenLink(paymentLink & "&custom=" & Uri.EscapeDataString(Helper._hwid))
     End Sub
 
     Private Sub shareemail_btn_Click(sender As Object, e As EventArgs) Handles shareemail_btn.Click

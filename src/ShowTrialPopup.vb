@@ -18,11 +18,8 @@ Public Class ShowTrialPopup
             ' escaped so any reserved characters in it stay inside the custom value.
             Dim paymentLink As String = "https://www.paypal.com/donate/?hosted_button_id=LIMITED_PLAN_BUTTON_ID"
 
-            ' Get the HWID value from the Helper form
-            Dim hwidValue As String = Helper._hwid
-
             ' Add the HWID value to the custom tag of the payment link
-            Dim customTag As String = "custom=" & Uri.EscapeDataString(hwidValue)
+            Dim customTag As String = "custom=" & Uri.EscapeDataString(Helper._hwid)
 
             ' Open the payment page with the updated custom tag
             Helper.OpenLink(paymentLink & "&" & customTag)
@@ -53,11 +50,8 @@ Public Class ShowTrialPopup
         If btnNo.Text = "Lifetime Plan" Then
             Dim paymentLink As String = "https://www.paypal.com/donate/?hosted_button_id=LIFETIME_PLAN_BUTTON_ID"
 
-            ' Get the HWID value from the Helper form
-            Dim hwidValue As String = Helper._hwid
-
             ' Add the HWID value to the custom tag of the payment link
-            Dim customTag As String = "custom=" & Uri.EscapeDataString(hwidValue)
+            Dim customTag As String = "custom=" & Uri.EscapeDataString(Helper._hwid)
 
             ' Open the payment page with the updated custom tag
             Helper.OpenLink(paymentLink & "&" & customTag)
@@ -133,8 +127,7 @@ Public Class ShowTrialPopup
         ElseIf isSpecificButton = "offline" Then
             ' Smaller than the designer's 9 pt so the longer offline text, which includes the
             ' device ID, fits the fixed box.
-            Dim currentFont As Font = New Font("Microsoft Sans Serif", 8, FontStyle.Bold) ' Create a smaller bold font for the longer message
-            txtMessage.Font = currentFont ' Set the font for the message control
+            txtMessage.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Bold) ' A smaller bold font for the longer message
 
             message = "We're so glad you're considering supporting the Neverawayteams project!" & vbNewLine & vbNewLine &
                       "Neverawayteams has detected that your company's firewall is blocking some of our features." & vbNewLine &

@@ -65,8 +65,6 @@ Public NotInheritable Class SplashScreen1
 
     Private Sub Donation_btn_Click(sender As Object, e As EventArgs) Handles Donation_btn.Click
         Dim valrinexDonation As String = "https://www.paypal.com/donate/?hosted_button_id=YOUR_BUTTON_ID"
-        Dim username = Helper._hwid
-        Dim tempValue = System.Uri.EscapeDataString("Thankyou")
-        Helper.OpenLink(valrinexDonation & "&custom=" & tempValue)
+        Helper.OpenLink(valrinexDonation & "&custom=" & Uri.EscapeDataString("Thankyou"))
     End Sub
 End Class
