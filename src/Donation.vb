@@ -3,7 +3,7 @@
 ''' only built-in way out.
 ''' </summary>
 Public Class Donation
-    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Donation_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' With no border the client area is the whole window, so this cap allows 5 pixels of width
         ' beyond the designed 1126 and no extra height.
         Me.MaximumSize = New Size(1131, 608) ' Set the maximum size

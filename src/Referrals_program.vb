@@ -241,7 +241,7 @@ vbCrLf & _
     End Sub
 
     Private Sub shareemail_btn_Click(sender As Object, e As EventArgs) Handles shareemail_btn.Click
-        Dim popup As New ShowTrialPopup(False)
+        Dim popup As New ShowTrialPopup("False")
         popup.GetEmail()
 
         shareemail_btn.Hide()
@@ -249,15 +249,15 @@ vbCrLf & _
 
     Private Sub referralcode_label_Click(sender As Object, e As EventArgs) Handles referralcode_label.Click
 
-        Dim x As String = InputBox("By entering a referral code, both you and your referral will receive an additional 5 days of Premium that can be used at any time." & vbCrLf & "Referral Code must have 13 Digits.", "Enter Referral code:")
+        Dim code As String = InputBox("By entering a referral code, both you and your referral will receive an additional 5 days of Premium that can be used at any time." & vbCrLf & "Referral Code must have 13 Digits.", "Enter Referral code:")
 
 
         ' A cancelled InputBox returns an empty string, which fails this test and shows the error.
         ' Only the length is checked; any 13 characters pass and are upper-cased before
         ' registering.
-        If Len(x) = 13 Then
+        If Len(code) = 13 Then
 
-            Helper.Registoreferrals(UCase(x))
+            Helper.Registoreferrals(UCase(code))
             Helper.LogAction("Referral code submitted.")
 
         Else

@@ -6,7 +6,7 @@ Public Class ShowTrialPopup
     Public Property DaysTrial As Integer
     Public price1, price2, price3
     Public totalnewuser
-    Dim isSpecificButton As String
+    Dim popupKind As String
 
     ''' <summary>
     ''' The label text set in Load selects the action, so these strings must match the ones assigned
@@ -72,9 +72,9 @@ Public Class ShowTrialPopup
     ''' <summary>
     ''' The argument is compared case-sensitively against "True", "False" and "offline" in Load.
     ''' </summary>
-    Public Sub New(ByVal isSpecificButton As String)
+    Public Sub New(ByVal popupKind As String)
         InitializeComponent()
-        Me.isSpecificButton = isSpecificButton
+        Me.popupKind = popupKind
     End Sub
     Public Sub GetEmail()
         Dim result As DialogResult = MessageBox.Show("By adding your email account, we will offer you 5 extra days of Premium that you can use anytime." & vbNewLine & "However, you need to confirm your email to claim the extra days. Do you want to enter your email now?", "Extra 5 Days", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -106,7 +106,7 @@ Public Class ShowTrialPopup
     Private Sub ShowTrialPopup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         txtMessage.BackColor = Color.Black
         Dim message As String
-        If isSpecificButton = "True" Then
+        If popupKind = "True" Then
             ' Set message and button text for the plan buttons
             message = "We're so glad you're considering supporting the Neverawayteams project!" & vbNewLine & vbNewLine &
                              "Choose a plan:" & vbNewLine & vbNewLine &
@@ -117,14 +117,14 @@ Public Class ShowTrialPopup
                              "Need help? Email us at helpdesk@premium-app.example."
             btnYes.Text = "Limited Time Plan"
             btnNo.Text = "Lifetime Plan"
-        ElseIf isSpecificButton = "False" Then
+        ElseIf popupKind = "False" Then
             message = "Welcome to Neverawayteams!" & vbNewLine & vbNewLine &
                       "As a new user, you're eligible for a " & DaysTrial & "-day free trial of our Premium features." &
                       " With this trial, you can explore all the features that Neverawayteams has to offer without any limitations." & vbNewLine & vbNewLine &
                       "After the trial ends, you can continue using the app in Free mode with limited features or choose to upgrade to our Premium plan for full access." & vbNewLine & vbNewLine &
                       "By sharing your email with us, we can offer you an additional " & additional_days & " days of Premium access as a token of our appreciation. We'll use your email to send occasional updates and promise not to spam you." &
                       " Would you like to provide your email and enjoy the extra days?"
-        ElseIf isSpecificButton = "offline" Then
+        ElseIf popupKind = "offline" Then
             ' Smaller than the designer's 9 pt so the longer offline text, which includes the
             ' device ID, fits the fixed box.
             txtMessage.Font = New Font("Microsoft Sans Serif", 8, FontStyle.Bold) ' A smaller bold font for the longer message

@@ -287,7 +287,7 @@ Public Class login
 
             ' Set when the account type does not allow entry. It chooses between the contact
             ' dialog and opening the main window.
-            Dim exit_forenable As Boolean = False
+            Dim entryDenied As Boolean = False
 
             Console.WriteLine(vbCrLf & Helper.Accountype_label.Text & vbCrLf)
             Console.WriteLine("Helper.Accountype_label: " & Helper.Accountype_label.Text)
@@ -303,17 +303,17 @@ Public Class login
 
                 Case "Blacklisted"
                     Console.WriteLine(Date.Now & " - " & "Versão blacklisted" & Helper.Accountype_label.Text)
-                    exit_forenable = True
+                    entryDenied = True
 
                 Case Else
                     Console.WriteLine(Date.Now & " - " & "algo esta mal com a base de dados")
-                    exit_forenable = True
+                    entryDenied = True
 
             End Select
 
             ' Puts the ID in the box and on the clipboard so the user can paste it into the
             ' support email the dialog asks for.
-            If exit_forenable = True Then
+            If entryDenied = True Then
                 Label3.Text = "Please contact us:"
                 registerkeytxt.Text = Helper.Get_HWID
                 Clipboard.SetText(Helper.Get_HWID)
@@ -325,7 +325,7 @@ Public Class login
             register.Show()
             Loadingbox.Hide()
             registerkeytxt.Show()
-            If exit_forenable = True Then
+            If entryDenied = True Then
                 MsgBox("Something went wrong." & vbCrLf & vbCrLf & "Please send us an email with your Alberenteams ID to : " & vbCrLf & "helpdesk@support.example" & vbCrLf & "We will help you out soon as possible!")
             Else
                 Label3.Text = "You're all set, enjoy AlbeRen!"
