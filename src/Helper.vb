@@ -378,7 +378,7 @@ Partial Public Class Helper
     ''' Gets a plain-text answer over HTTP.
     ''' </summary>
     Private Shared Function Fetch(url As String, Optional timeoutMs As Integer = 10000) As String
-        Dim request As Net.HttpWebRequest = CType(Net.WebRequest.Create(url), Net.HttpWebRequest)
+        Dim request As Net.WebRequest = Net.WebRequest.Create(url)
         request.Timeout = timeoutMs
         Using response As Net.WebResponse = request.GetResponse(), reader As New IO.StreamReader(response.GetResponseStream())
             Return reader.ReadToEnd()

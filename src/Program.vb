@@ -213,11 +213,11 @@ Module Program
 
     Private Function FormatFileSize(bytes As Long) As String
         If bytes >= 1048576 Then
-            Return CStr(Math.Round(bytes / 1048576.0, 2)) & " MB"
+            Return Math.Round(bytes / 1048576.0, 2) & " MB"
         ElseIf bytes >= 1024 Then
-            Return CStr(Math.Round(bytes / 1024.0, 1)) & " KB"
+            Return Math.Round(bytes / 1024.0, 1) & " KB"
         Else
-            Return CStr(bytes) & " bytes"
+            Return bytes & " bytes"
         End If
     End Function
 
